@@ -1,0 +1,32 @@
+Public Class Doc_Form
+
+    Private Sub DocBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles DocBindingNavigatorSaveItem.Click
+        ' Set before EndEdit so the binding copies the questionnaire id into a new row.
+        Id_anketaTextBox.Text = global_id_anketa
+        Me.Validate()
+        Me.DocBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.FaktNaznDataSet)
+        Me.Close()
+    End Sub
+
+    Private Sub Doc_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.DocTableAdapter.Fill(Me.FaktNaznDataSet.doc, global_id_anketa)
+
+        'создаем запись, если таковой нет в БД
+        If DocBindingSource.Count = 0 Then
+            DocBindingSource.AddNew()
+        End If
+
+        'выбор закладки контрола
+        TabControl1.SelectedIndex = 0
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        Me.Validate()
+        Me.DocBindingSource.EndEdit()
+        ' The navigator already removed the row; this sends the deletion to the database.
+        Me.TableAdapterManager.UpdateAll(Me.FaktNaznDataSet)
+        Me.Close()
+    End Sub
+
+End Class

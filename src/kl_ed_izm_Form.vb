@@ -1,0 +1,14 @@
+Public Class kl_ed_izm_Form
+    Private Sub kl_ed_izm_Form_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Fill clears the table first, so rows never duplicate.
+        Me.Kl_ed_izmTableAdapter.Fill(Me.DataSet.kl_ed_izm)
+
+    End Sub
+
+    Private Sub Kl_ed_izmDataGridView_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kl_ed_izmDataGridView.CellContentClick
+        ' Clicking content in any cell, not only the link, returns the current row's code and
+        ' closes.
+        select_ed_izm = CStr(Kl_ed_izmDataGridView.Item("Kod", Kl_ed_izmDataGridView.CurrentRow.Index).Value)
+        Me.Close()
+    End Sub
+End Class
