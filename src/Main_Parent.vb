@@ -1,0 +1,3 @@
+Public Class Main_Parent
+
+End Class

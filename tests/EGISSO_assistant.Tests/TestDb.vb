@@ -1,0 +1,29 @@
+' Each test that needs the database gets a new one made from the program's schema.sql,
+' and the program's connection setting points at it.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module TestDb
+
+    Public Function Fresh() As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "egisso-" & Guid.NewGuid().ToString("N") & ".sqlite")
+        Dim connectionString = "Data Source=" & path
+        Using connection As New Devart.Data.SQLite.SQLiteConnection(connectionString)
+            connection.Open()
+            Dim command = connection.CreateCommand()
+            command.CommandText = File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
+            command.ExecuteNonQuery()
+        End Using
+        Global.EGISSO_assistant.My.MySettings.Default.ConnectionString = connectionString
+        Return connectionString
+    End Function
+
+    Public Function Scalar(sql As String) As Object
+        Using connection As New Devart.Data.SQLite.SQLiteConnection(Global.EGISSO_assistant.My.MySettings.Default.ConnectionString)
+            connection.Open()
+            Dim command = connection.CreateCommand()
+            command.CommandText = sql
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
+End Module
