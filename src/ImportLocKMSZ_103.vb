@@ -9,7 +9,7 @@ Public Class ImportLocKMSZ_103
     End Sub
 
     Private Sub OpenFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        If File.Exists(OpenFileDialog1.FileName) Then
+        If IO.File.Exists(OpenFileDialog1.FileName) Then
             ' Exceptions not handled inside xml_im, such as a failed XML load, are dropped here
             ' silently, and the form stays open.
             Try

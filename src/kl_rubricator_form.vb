@@ -24,7 +24,7 @@ Public Class kl_rubricator_form
         Dim name As String = ""
         Dim mass As String()
         ' The file is read as Windows-1251.
-        Dim text_lines As String() = File.ReadAllLines(path, System.Text.Encoding.GetEncoding(1251))
+        Dim text_lines As String() = IO.File.ReadAllLines(path, System.Text.Encoding.GetEncoding(1251))
         ProgressBar1.Maximum = text_lines.Length
         ProgressBar1.Value = 0
         For Each line As String In text_lines
