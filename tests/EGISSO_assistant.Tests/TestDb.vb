@@ -10,7 +10,7 @@ Public Module TestDb
         Using connection As New Devart.Data.SQLite.SQLiteConnection(connectionString)
             connection.Open()
             Dim command = connection.CreateCommand()
-            command.CommandText = File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
+            command.CommandText = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
             command.ExecuteNonQuery()
         End Using
         Global.EGISSO_assistant.My.MySettings.Default.ConnectionString = connectionString
