@@ -14,4 +14,49 @@ Module Egisso_Modul
     Public file As String 'обрабатываемый файл
     Public err As Integer 'счетчик ошибок
     Public datat As DataTable 'не прошедшие сверку ответы
+
+    ''' <summary>
+    ''' Loads the first sheet of the spreadsheet named by file (.xls, .xlsx) into the grid: one column per
+    ''' header cell, named by its text, then a grid row per sheet row.
+    ''' </summary>
+    Public Sub OpenSheet(ByVal grid As DataGridView)
+        Using stream = IO.File.Open(file, IO.FileMode.Open, IO.FileAccess.Read)
+            Using reader = ExcelDataReader.ExcelReaderFactory.CreateReader(stream)
+                Dim header As Boolean = True
+                Do While reader.Read()
+                    Dim cells(reader.FieldCount - 1) As Object
+                    For i = 0 To reader.FieldCount - 1
+                        cells(i) = Convert.ToString(reader.GetValue(i))
+                    Next
+                    Fill_grid(grid, cells, header)
+                    header = False
+                Loop
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Loads the ";"-separated text in code page 1251 named by file into the grid, the first line naming the columns.
+    ''' </summary>
+    Public Sub OpenCSV(ByVal grid As DataGridView)
+        Dim header As Boolean = True
+        For Each line In IO.File.ReadAllLines(file, System.Text.Encoding.GetEncoding(1251))
+            If line.Trim() <> "" Then
+                Fill_grid(grid, line.Split(";"c), header)
+                header = False
+            End If
+        Next
+    End Sub
+
+    Private Sub Fill_grid(ByVal grid As DataGridView, ByVal cells As Object(), ByVal header As Boolean)
+        If header Then
+            grid.Columns.Clear()
+            For Each name In cells
+                grid.Columns.Add(CStr(name).Trim(), CStr(name).Trim())
+            Next
+        Else
+            ReDim Preserve cells(grid.ColumnCount - 1)
+            grid.Rows.Add(cells)
+        End If
+    End Sub
 End Module
