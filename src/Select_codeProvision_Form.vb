@@ -1,0 +1,12 @@
+Public Class Select_codeProvision_Form
+    'выбор формы предоставления
+
+    Private Sub Select_codeProvision_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Kl_formaTableAdapter.Fill(Me.DataSet.kl_forma)
+    End Sub
+
+    Private Sub Kl_formaDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kl_formaDataGridView.CellContentClick
+        select_form = CStr(Kl_formaDataGridView.Item(1, Kl_formaDataGridView.CurrentCell.RowIndex).Value)
+        Me.Close()
+    End Sub
+End Class
