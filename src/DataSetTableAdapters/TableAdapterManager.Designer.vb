@@ -953,8 +953,8 @@ Namespace DataSetTableAdapters
                 End If
                 If (Not (Me._import_tableTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._import_tableTableAdapter, Me._import_tableTableAdapter.Connection)
-                    Me._import_tableTableAdapter.Connection = CType(workConnection,System.Data.SqlClient.SqlConnection)
-                    Me._import_tableTableAdapter.Transaction = CType(workTransaction,System.Data.SqlClient.SqlTransaction)
+                    Me._import_tableTableAdapter.Connection = CType(workConnection,Devart.Data.SQLite.SQLiteConnection)
+                    Me._import_tableTableAdapter.Transaction = CType(workTransaction,System.Data.Common.DbTransaction)
                     If Me._import_tableTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._import_tableTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._import_tableTableAdapter.Adapter)
@@ -1108,7 +1108,7 @@ Namespace DataSetTableAdapters
                     Me._kl_mszTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._import_tableTableAdapter) Is Nothing) Then
-                    Me._import_tableTableAdapter.Connection = CType(revertConnections(Me._import_tableTableAdapter),System.Data.SqlClient.SqlConnection)
+                    Me._import_tableTableAdapter.Connection = CType(revertConnections(Me._import_tableTableAdapter),Devart.Data.SQLite.SQLiteConnection)
                     Me._import_tableTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._kl_mer_soc_zachTableAdapter) Is Nothing) Then

@@ -549,7 +549,7 @@ Namespace DataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Devart.Data.SQLite.SQLiteCommand(12) {}
+            Me._commandCollection = New Devart.Data.SQLite.SQLiteCommand(13) {}
             Me._commandCollection(0) = New Devart.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT        n, SNILS, fa, im, ot, dr, pol, gorod, raion, oblast, strana, iden"& _ 
@@ -845,6 +845,21 @@ Namespace DataSetTableAdapters
             param.IsNullable = true
             param.SourceColumn = "id_postav"
             Me._commandCollection(12).Parameters.Add(param)
+            Me._commandCollection(13) = New Devart.Data.SQLite.SQLiteCommand()
+            Me._commandCollection(13).Connection = Me.Connection
+            Me._commandCollection(13).CommandText = "DELETE FROM anketa"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (id_postav = :id_postav) AND (n NOT IN"& _ 
+                "                             (SELECT        MIN(n)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                               FROM            anketa"& _ 
+                " AS a"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                               WHERE        (id_postav = :id_postav)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                               GROUP B"& _ 
+                "Y SNILS, fa, im, ot, dr, pol))"
+            Me._commandCollection(13).CommandType = Global.System.Data.CommandType.Text
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "id_postav"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.integer
+            param.Size = 8
+            param.IsNullable = true
+            param.SourceColumn = "id_postav"
+            Me._commandCollection(13).Parameters.Add(param)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1535,6 +1550,33 @@ Namespace DataSetTableAdapters
             Else
                 Return CType(returnValue,Object)
             End If
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, false)>  _
+        Public Overloads Overridable Function DeleteDouble(ByVal id_postav As Global.System.Nullable(Of Long)) As Integer
+            Dim command As Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(13)
+            If (id_postav.HasValue = true) Then
+                CType(command.Parameters(0),Devart.Data.SQLite.SQLiteParameter).Value = CType(id_postav.Value,Long)
+            Else
+                CType(command.Parameters(0),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
         End Function
     End Class
     
