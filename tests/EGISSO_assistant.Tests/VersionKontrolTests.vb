@@ -1,0 +1,44 @@
+Public Class VersionKontrolTests
+
+    ' The handlers end in a message box; a timer closes it so the handler returns.
+    Private Shared Sub ClickAndCloseMessage(button As Button)
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToArray()
+                                        f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        button.PerformClick()
+        closer.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub VersionFormUpdatesAnEmptyDatabaseThenVersionsAgree()
+        TestDb.Fresh()
+        Using form As New Version_Form()
+            form.Show()
+            Assert.StartsWith("Версии ПО: ", form.Label1.Text)
+            ClickAndCloseMessage(form.Button1)
+            Assert.Equal("Версии ПО и БД совпадают", form.Label1.Text)
+        End Using
+        Assert.Equal(1L, TestDb.Scalar("SELECT COUNT(*) FROM pragma_table_info('Fakt_nazn') WHERE name = 'equivalentAmount'"))
+    End Sub
+
+    <Fact>
+    Public Sub KontrolReportsAnIncompleteFactAndNotACompleteOne()
+        TestDb.Fresh()
+        TestDb.Scalar("INSERT INTO anketa (n, SNILS, fa, im, ot, dr, pol) VALUES (1, '111-111-111 11', 'Иванов', 'Иван', 'Иванович', '1980-01-01', 'М');" &
+                      "INSERT INTO Fakt_nazn (id, LMSZID, categoryID, decision_date, dateStart, usingSign, formCode, amount) VALUES " &
+                      "('full', 'l', 'c', '2020-01-01', '2020-01-01', 0, '01', 100), ('part', NULL, 'c', '2020-01-01', '2020-01-01', 0, '01', 100);" &
+                      "INSERT INTO recipient (id_fakt, snils, id_anketa) VALUES ('full', '111-111-111 11', 1), ('part', '111-111-111 11', 1);")
+        Using form As New KontrolForm()
+            form.Show()
+            ClickAndCloseMessage(form.Button1)
+            Dim ids = form.Kontrol_DataSet.DataTable1.Select(Function(r) r.id).ToList()
+            Assert.Contains("part", ids)
+            Assert.DoesNotContain("full", ids)
+        End Using
+    End Sub
+
+End Class
