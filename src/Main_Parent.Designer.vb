@@ -36,6 +36,8 @@ Partial Class Main_Parent
         Me.РубрикаторToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.УровниНПАToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СменаПароляToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.КонтрольДанныхToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ОбновлениеБДToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -133,7 +135,7 @@ Partial Class Main_Parent
         '
         'СервисToolStripMenuItem
         '
-        Me.СервисToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.СменаПароляToolStripMenuItem})
+        Me.СервисToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.СменаПароляToolStripMenuItem, Me.КонтрольДанныхToolStripMenuItem, Me.ОбновлениеБДToolStripMenuItem})
         Me.СервисToolStripMenuItem.Name = "СервисToolStripMenuItem"
         Me.СервисToolStripMenuItem.Text = "Сервис"
         '
@@ -141,6 +143,16 @@ Partial Class Main_Parent
         '
         Me.СменаПароляToolStripMenuItem.Name = "СменаПароляToolStripMenuItem"
         Me.СменаПароляToolStripMenuItem.Text = "Смена пароля"
+        '
+        'КонтрольДанныхToolStripMenuItem
+        '
+        Me.КонтрольДанныхToolStripMenuItem.Name = "КонтрольДанныхToolStripMenuItem"
+        Me.КонтрольДанныхToolStripMenuItem.Text = "Внутренний контроль данных"
+        '
+        'ОбновлениеБДToolStripMenuItem
+        '
+        Me.ОбновлениеБДToolStripMenuItem.Name = "ОбновлениеБДToolStripMenuItem"
+        Me.ОбновлениеБДToolStripMenuItem.Text = "Обновление БД"
         '
         'Main_Parent
         '
@@ -178,4 +190,6 @@ Partial Class Main_Parent
     Friend WithEvents РубрикаторToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents УровниНПАToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СменаПароляToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents КонтрольДанныхToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ОбновлениеБДToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

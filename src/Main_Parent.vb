@@ -52,4 +52,12 @@ Public Class Main_Parent
     Private Sub СменаПароляToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles СменаПароляToolStripMenuItem.Click
         new_pass.Show()
     End Sub
+
+    Private Sub КонтрольДанныхToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles КонтрольДанныхToolStripMenuItem.Click
+        KontrolForm.Show()
+    End Sub
+
+    Private Sub ОбновлениеБДToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ОбновлениеБДToolStripMenuItem.Click
+        Version_Form.Show()
+    End Sub
 End Class
