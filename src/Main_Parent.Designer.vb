@@ -19,11 +19,15 @@ Partial Class Main_Parent
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ПоставщикиToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ЛМСЗToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СтатистикаToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ПроверкаToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СправочникиToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СервисToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ВыборПоставщикаToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ЗагрузкаРеестра102ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ЗагрузкаРеестра103ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ВыгрузкаРеестраToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СтатистикаОтветовToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СтатистикаЗапросовToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ПроверкаЗапросовToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -43,7 +47,7 @@ Partial Class Main_Parent
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ПоставщикиToolStripMenuItem, Me.СтатистикаToolStripMenuItem, Me.ПроверкаToolStripMenuItem, Me.СправочникиToolStripMenuItem, Me.СервисToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ПоставщикиToolStripMenuItem, Me.ЛМСЗToolStripMenuItem, Me.СтатистикаToolStripMenuItem, Me.ПроверкаToolStripMenuItem, Me.СправочникиToolStripMenuItem, Me.СервисToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 24)
@@ -59,6 +63,27 @@ Partial Class Main_Parent
         '
         Me.ВыборПоставщикаToolStripMenuItem.Name = "ВыборПоставщикаToolStripMenuItem"
         Me.ВыборПоставщикаToolStripMenuItem.Text = "Выбор поставщика"
+        '
+        'ЛМСЗToolStripMenuItem
+        '
+        Me.ЛМСЗToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ЗагрузкаРеестра102ToolStripMenuItem, Me.ЗагрузкаРеестра103ToolStripMenuItem, Me.ВыгрузкаРеестраToolStripMenuItem})
+        Me.ЛМСЗToolStripMenuItem.Name = "ЛМСЗToolStripMenuItem"
+        Me.ЛМСЗToolStripMenuItem.Text = "Реестр ЛМСЗ"
+        '
+        'ЗагрузкаРеестра102ToolStripMenuItem
+        '
+        Me.ЗагрузкаРеестра102ToolStripMenuItem.Name = "ЗагрузкаРеестра102ToolStripMenuItem"
+        Me.ЗагрузкаРеестра102ToolStripMenuItem.Text = "Загрузка реестра ЛМСЗ (формат 1.0.2)"
+        '
+        'ЗагрузкаРеестра103ToolStripMenuItem
+        '
+        Me.ЗагрузкаРеестра103ToolStripMenuItem.Name = "ЗагрузкаРеестра103ToolStripMenuItem"
+        Me.ЗагрузкаРеестра103ToolStripMenuItem.Text = "Загрузка реестра ЛМСЗ (формат 1.0.3)"
+        '
+        'ВыгрузкаРеестраToolStripMenuItem
+        '
+        Me.ВыгрузкаРеестраToolStripMenuItem.Name = "ВыгрузкаРеестраToolStripMenuItem"
+        Me.ВыгрузкаРеестраToolStripMenuItem.Text = "Контроль категорий и выгрузка реестра ЛМСЗ"
         '
         'СтатистикаToolStripMenuItem
         '
@@ -173,11 +198,15 @@ Partial Class Main_Parent
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ПоставщикиToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ЛМСЗToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СтатистикаToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ПроверкаToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СправочникиToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СервисToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ВыборПоставщикаToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ЗагрузкаРеестра102ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ЗагрузкаРеестра103ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ВыгрузкаРеестраToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СтатистикаОтветовToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СтатистикаЗапросовToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ПроверкаЗапросовToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -5,6 +5,18 @@ Public Class Main_Parent
         Posatv_Form.ShowDialog()
     End Sub
 
+    Private Sub ЗагрузкаРеестра102ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ЗагрузкаРеестра102ToolStripMenuItem.Click
+        ImportLocKMSZ.Show()
+    End Sub
+
+    Private Sub ЗагрузкаРеестра103ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ЗагрузкаРеестра103ToolStripMenuItem.Click
+        ImportLocKMSZ_103.Show()
+    End Sub
+
+    Private Sub ВыгрузкаРеестраToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ВыгрузкаРеестраToolStripMenuItem.Click
+        Kontrol_Kategory_Form.Show()
+    End Sub
+
     Private Sub СтатистикаОтветовToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles СтатистикаОтветовToolStripMenuItem.Click
         Import_ANS_Form.Show()
     End Sub
