@@ -21,7 +21,7 @@ Public Class Check_Form
 
     Sub ident(ByVal file_ As String)
         Dim reader As XmlReader
-        System.IO.File.Delete(file_ & "_protokol.csv")
+        System.IO.File.Delete(file_ & "_.protokol")
         Dim settings As New XmlReaderSettings()
         settings.Schemas.Add(Nothing, My.Application.Info.DirectoryPath & "\req.xsd")
         settings.ValidationType = ValidationType.Schema
@@ -53,7 +53,7 @@ Public Class Check_Form
 
     Sub valid(ByVal file_ As String)
         Dim reader As XmlReader
-        System.IO.File.Delete(file_ & "_protokol.csv")
+        System.IO.File.Delete(file_ & "_.protokol")
         Dim settings As New XmlReaderSettings()
         settings.Schemas.Add(Nothing, My.Application.Info.DirectoryPath & "\req.xsd")
         settings.ValidationType = ValidationType.Schema

@@ -89,7 +89,7 @@ Public Class Import_ANS_Form
         Dim resultat As String = ""
         Dim dokum As XDocument = Nothing
         Dim str_() As String
-        str_ = Split(CStr(file), "-")
+        str_ = Split(IO.Path.GetFileName(file), "-")
         postav = Replace(str_(3), "'", "''")
 
         Try

@@ -79,7 +79,7 @@ Public Class Import_xml_Form
         Dim dr As String = ""
         Dim str As String = ""
         Dim file1 As System.Xml.Linq.XDocument = Nothing
-        Dim mass As String() = Split(file, "-")
+        Dim mass As String() = Split(IO.Path.GetFileName(file), "-")
         Dim post As String = mass(3).Replace("'", "''")
 
         Try
