@@ -455,7 +455,7 @@ Namespace FaktNaznDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.Devart.Data.SQLite.SQLiteCommand(2) {}
+            Me._commandCollection = New Global.Devart.Data.SQLite.SQLiteCommand(4) {}
             Me._commandCollection(0) = New Global.Devart.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT        anketa.SNILS, anketa.fa, anketa.im, anketa.ot, anketa.dr, anketa.po"& _ 
@@ -500,6 +500,28 @@ Namespace FaktNaznDataSetTableAdapters
             param.IsNullable = true
             param.SourceColumn = "id_anketa"
             Me._commandCollection(2).Parameters.Add(param)
+            Me._commandCollection(3) = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._commandCollection(3).Connection = Me.Connection
+            Me._commandCollection(3).CommandText = "SELECT        anketa.SNILS, anketa.fa, anketa.im, anketa.ot, anketa.dr, anketa.po"& _ 
+                "l, anketa.n, doc.pas_seria, doc.pas_nomer, doc.pas_date, doc.pas_kem, doc.in_nome"& _ 
+                "r, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         doc.in_date, doc.in_kem, doc.rogd_seri"& _ 
+                "a, doc.rogd_nomer, doc.rogd_date, doc.rogd_kem, id_fakt, reason.id as reason_id"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FR"& _ 
+                "OM            reason INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         anketa ON anketa.n"& _ 
+                " = reason.id_anketa LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         doc ON anketa"& _ 
+                ".n = doc.id_anketa"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (reason.id_fakt = :id_fakt)"
+            Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "id_fakt"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.Size = 36
+            param.IsNullable = true
+            param.SourceColumn = "id_fakt"
+            Me._commandCollection(3).Parameters.Add(param)
+            Me._commandCollection(4) = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._commandCollection(4).Connection = Me.Connection
+            Me._commandCollection(4).CommandText = "DELETE FROM reason"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (id_fakt NOT IN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"          "& _ 
+                "                   (SELECT        id"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                               FROM            Fakt_nazn))"
+            Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -524,6 +546,24 @@ Namespace FaktNaznDataSetTableAdapters
             Dim dataTable As FaktNaznDataSet.ReasonViewDataTable = New FaktNaznDataSet.ReasonViewDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillBy(ByVal dataTable As FaktNaznDataSet.ReasonViewDataTable, ByVal id_fakt As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(3)
+            If (id_fakt Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("id_fakt")
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(id_fakt,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -589,6 +629,28 @@ Namespace FaktNaznDataSetTableAdapters
                 command.Parameters(0).Value = CType(id_fakt,String)
             End If
             command.Parameters(1).Value = CType(id_anketa,Long)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, false)>  _
+        Public Overloads Overridable Function DeleteReason_not_fakt() As Integer
+            Dim command As Global.Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(4)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then

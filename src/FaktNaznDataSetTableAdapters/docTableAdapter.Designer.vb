@@ -143,6 +143,19 @@ Namespace FaktNaznDataSetTableAdapters
             tableMapping.ColumnMappings.Add("p1", "p1")
             tableMapping.ColumnMappings.Add("p2", "p2")
             Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM doc"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (id_anketa = :Original_id_anketa)"
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Dim param As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_id_anketa"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Int64
+            param.Size = 8
+            param.IsNullable = true
+            param.SourceColumn = "id_anketa"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Devart.Data.SQLite.SQLiteCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO ""main"".""doc"" (""id_anketa"", ""SNILS"", ""pas_seria"", ""pas_nomer"", ""pas_date"""& _ 
@@ -151,7 +164,7 @@ Namespace FaktNaznDataSetTableAdapters
                 "date, :pas_kem, :in_nomer, :in_date, :in_kem, :rogd_seria, :rogd_nomer, :rogd_date,"& _ 
                 " :rogd_kem, :p1, :p2)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Dim param As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
+            param = New Devart.Data.SQLite.SQLiteParameter()
             param.ParameterName = "id_anketa"
             param.DbType = Global.System.Data.DbType.Int64
             param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Int64
