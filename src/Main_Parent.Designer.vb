@@ -19,12 +19,16 @@ Partial Class Main_Parent
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ПоставщикиToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.АнкетыToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ФактыToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ЛМСЗToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СтатистикаToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ПроверкаToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СправочникиToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.СервисToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ВыборПоставщикаToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.КартотекаToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ФактыНазначенияToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ЗагрузкаРеестра102ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ЗагрузкаРеестра103ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ВыгрузкаРеестраToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -47,7 +51,7 @@ Partial Class Main_Parent
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ПоставщикиToolStripMenuItem, Me.ЛМСЗToolStripMenuItem, Me.СтатистикаToolStripMenuItem, Me.ПроверкаToolStripMenuItem, Me.СправочникиToolStripMenuItem, Me.СервисToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ПоставщикиToolStripMenuItem, Me.АнкетыToolStripMenuItem, Me.ФактыToolStripMenuItem, Me.ЛМСЗToolStripMenuItem, Me.СтатистикаToolStripMenuItem, Me.ПроверкаToolStripMenuItem, Me.СправочникиToolStripMenuItem, Me.СервисToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 24)
@@ -63,6 +67,28 @@ Partial Class Main_Parent
         '
         Me.ВыборПоставщикаToolStripMenuItem.Name = "ВыборПоставщикаToolStripMenuItem"
         Me.ВыборПоставщикаToolStripMenuItem.Text = "Выбор поставщика"
+        '
+        'АнкетыToolStripMenuItem
+        '
+        Me.АнкетыToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.КартотекаToolStripMenuItem})
+        Me.АнкетыToolStripMenuItem.Name = "АнкетыToolStripMenuItem"
+        Me.АнкетыToolStripMenuItem.Text = "Застрахованные лица"
+        '
+        'КартотекаToolStripMenuItem
+        '
+        Me.КартотекаToolStripMenuItem.Name = "КартотекаToolStripMenuItem"
+        Me.КартотекаToolStripMenuItem.Text = "Картотека застрахованных лиц"
+        '
+        'ФактыToolStripMenuItem
+        '
+        Me.ФактыToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ФактыНазначенияToolStripMenuItem})
+        Me.ФактыToolStripMenuItem.Name = "ФактыToolStripMenuItem"
+        Me.ФактыToolStripMenuItem.Text = "Факты назначения"
+        '
+        'ФактыНазначенияToolStripMenuItem
+        '
+        Me.ФактыНазначенияToolStripMenuItem.Name = "ФактыНазначенияToolStripMenuItem"
+        Me.ФактыНазначенияToolStripMenuItem.Text = "Факты назначения МСЗ"
         '
         'ЛМСЗToolStripMenuItem
         '
@@ -198,12 +224,16 @@ Partial Class Main_Parent
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ПоставщикиToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents АнкетыToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ФактыToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ЛМСЗToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СтатистикаToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ПроверкаToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СправочникиToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СервисToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ВыборПоставщикаToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents КартотекаToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ФактыНазначенияToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ЗагрузкаРеестра102ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ЗагрузкаРеестра103ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ВыгрузкаРеестраToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -5,6 +5,14 @@ Public Class Main_Parent
         Posatv_Form.ShowDialog()
     End Sub
 
+    Private Sub КартотекаToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles КартотекаToolStripMenuItem.Click
+        ANKETA_Form.Show()
+    End Sub
+
+    Private Sub ФактыНазначенияToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ФактыНазначенияToolStripMenuItem.Click
+        FaktNaznForm.Show()
+    End Sub
+
     Private Sub ЗагрузкаРеестра102ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ЗагрузкаРеестра102ToolStripMenuItem.Click
         ImportLocKMSZ.Show()
     End Sub
