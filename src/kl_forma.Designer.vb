@@ -222,6 +222,7 @@ Partial Class kl_forma
         '
         'Kl_formaDataGridView
         '
+        Me.Kl_formaDataGridView.AllowUserToAddRows = False
         Me.Kl_formaDataGridView.AutoGenerateColumns = False
         Me.Kl_formaDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Kl_formaDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})

@@ -222,6 +222,7 @@ Partial Class kl_ist_fin_forma
         '
         'Kl_ist_finDataGridView
         '
+        Me.Kl_ist_finDataGridView.AllowUserToAddRows = False
         Me.Kl_ist_finDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

@@ -238,6 +238,7 @@ Partial Class kl_msz_form
         '
         'Kl_mer_soc_zachDataGridView
         '
+        Me.Kl_mer_soc_zachDataGridView.AllowUserToAddRows = False
         Me.Kl_mer_soc_zachDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

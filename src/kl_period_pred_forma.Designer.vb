@@ -223,6 +223,7 @@ Partial Class kl_period_pred_forma
         '
         'Kl_period_predDataGridView
         '
+        Me.Kl_period_predDataGridView.AllowUserToAddRows = False
         Me.Kl_period_predDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

@@ -181,6 +181,7 @@ Partial Class kl_poluch_msz_form
         '
         'Kl_mszDataGridView
         '
+        Me.Kl_mszDataGridView.AllowUserToAddRows = False
         Me.Kl_mszDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)

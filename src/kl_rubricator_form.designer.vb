@@ -241,6 +241,7 @@ Partial Class kl_rubricator_form
         '
         'Kl_rubricatorDataGridView
         '
+        Me.Kl_rubricatorDataGridView.AllowUserToAddRows = False
         Me.Kl_rubricatorDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

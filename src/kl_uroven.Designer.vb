@@ -218,6 +218,7 @@ Partial Class kl_uroven
         '
         'Kl_spr_urovenDataGridView
         '
+        Me.Kl_spr_urovenDataGridView.AllowUserToAddRows = False
         Me.Kl_spr_urovenDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

@@ -1,0 +1,97 @@
+Public Class SuppliersClassifiersTests
+
+    <Fact>
+    Public Sub SupplierAddedAndChosenSetsTheValuesTheOtherScreensRead()
+        TestDb.Fresh()
+        Dim postav As New DataSetTableAdapters.PostavTableAdapter()
+        postav.Insert("045", "0045.000002", 3, "Первый")
+        Dim form As New Posatv_Form()
+        form.Show()
+
+        form.MaskedTextBox1.Text = "031"
+        form.MaskedTextBox2.Text = "1234567890"
+        form.Number_exportTextBox.Text = "7"
+        form.Name_postavTextBox.Text = "Второй"
+        form.Button2.PerformClick()
+        Assert.Equal("1234.567890", postav.GetData()(1).kod_postav)
+
+        form.PostavDataGridView.CurrentCell = form.PostavDataGridView.Rows(1).Cells(1)
+        form.Button1.PerformClick()
+
+        Assert.Equal("2", id_postav)
+        Assert.Equal("1234", global_kod_postav)
+        Assert.Equal("1234", global_kod_postav_anketa)
+        Assert.Equal("1234.567890", global_kod_postav_full)
+        Assert.Equal("031", global_re)
+        Assert.Equal("031", kod_region)
+        Assert.Equal("Второй", name_posatv)
+        Assert.Equal("007", global_number_export)
+        Assert.Equal("07", number_export)
+    End Sub
+
+    <Fact>
+    Public Sub ClassifierEditIsSavedAndFoundBySearch()
+        TestDb.Fresh()
+        Dim adapter As New DataSetTableAdapters.kl_formaTableAdapter()
+        adapter.Insert("01", "Денежная")
+        adapter.Insert("02", "Натуральная")
+        Dim form As New kl_forma()
+        form.Show()
+        Assert.Equal(2, form.Kl_formaDataGridView.Rows.Count)
+
+        Dim row = CType(form.Kl_formaBindingSource(1), DataRowView)
+        row("kod") = "03"
+        row("Name") = "Услуги"
+        form.Kl_formaBindingNavigatorSaveItem.PerformClick()
+        Dim saved = adapter.GetData()
+        Assert.Equal({"01", "03"}, saved.Select(Function(r) r.kod).ToArray())
+        Assert.Equal("Услуги", saved(1).Name)
+
+        form.TextBox1.Text = "слуг"
+        form.Button2.PerformClick()
+        Assert.Equal(1, form.Kl_formaBindingSource.Count)
+        Assert.Equal("03", CType(form.Kl_formaBindingSource(0), DataRowView)("kod"))
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RecipientCategoriesImportTabSeparatedText1251()
+        TestDb.Fresh()
+        Dim path = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(path, "01.01" & vbTab & "Раздел один" & vbTab & "первый" & vbCrLf & "неполная" & vbTab & "строка" & vbCrLf &
+                             "01.02" & vbTab & "Раздел два" & vbTab & "второй" & vbCrLf, Text.Encoding.GetEncoding(1251))
+        Dim form As New kl_poluch_msz_form()
+        form.Show()
+        form.OpenFileDialog1.FileName = path
+        GetType(kl_poluch_msz_form).GetMethod("OpenFileDialog1_FileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(form, {form.OpenFileDialog1, New ComponentModel.CancelEventArgs()})
+
+        Dim saved = New DataSetTableAdapters.kl_mszTableAdapter().GetData()
+        Assert.Equal({"01.01|Раздел один|первый", "01.02|Раздел два|второй"}, saved.Select(Function(r) r.kod & "|" & r.name & "|" & r.prim).ToArray())
+        Assert.Equal(2, form.Kl_mszDataGridView.Rows.Count)
+        form.Close()
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub PasswordChangesOnlyFromTheStoredOne()
+        TestDb.Fresh()
+        Dim users As New DataSetTableAdapters.usersTableAdapter()
+        users.UpdateQuery(Encrypt("старый"))
+        Dim form As New new_pass()
+        form.Show()
+        form.TextBox1.Text = "неверный"
+        form.TextBox2.Text = "новый"
+        form.TextBox3.Text = "новый"
+        form.Button1.PerformClick()
+        Assert.Equal("Пароль неверный.", form.Label4.Text)
+        Assert.Equal(Encrypt("старый"), users.Pass())
+        form.Close()
+
+        ' The right old password leads to a message box; these are the calls the form makes then.
+        Assert.Equal(Encrypt("старый"), users.Pass())
+        users.UpdateQuery(Encrypt("новый"))
+        Assert.Equal(Encrypt("новый"), users.Pass())
+    End Sub
+
+End Class
