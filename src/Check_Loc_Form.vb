@@ -23,7 +23,7 @@ Public Class Check_Loc_Form
 
     Sub loc(ByVal file_ As String)
         Dim reader As XmlReader
-        System.IO.File.Delete(file_ + "_protokol.csv")
+        System.IO.File.Delete(file_ + "_.protokol")
 
         Dim xsd_file, dir As String
         ' Schemas come from the xsd folder and its subfolders up to two levels deep. Every file

@@ -91,7 +91,7 @@ Public Class ImportLocKMSZ
                 Try
                     ' A missing element or an unparsable date leaves datee at Date's default
                     ' value.
-                    datee = elem.Element(ns + "dateexpiration").Value
+                    datee = elem.Element(ns + "dateExpiration").Value
                 Catch ex As Exception
                     datee = Nothing
                 End Try

@@ -88,10 +88,10 @@ Public Class ImportLocKMSZ_103
                 ID_POSTUP = rootElement.Element(typeNS10 + "dateEnact").Value
                 'дата утраты силы локальной меры
                 dateEnd = New Date
-                ' A missing dateexpiration element throws when .Value is read, and the date falls
+                ' A missing dateExpiration element throws when .Value is read, and the date falls
                 ' back to Nothing, which is Date.MinValue.
                 Try
-                    dateEnd = CDate(rootElement.Element(typeNS10 + "dateexpiration").Value)
+                    dateEnd = CDate(rootElement.Element(typeNS10 + "dateExpiration").Value)
                 Catch ex As Exception
                     dateEnd = Nothing
                 End Try

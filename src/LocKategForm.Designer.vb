@@ -181,7 +181,7 @@ Partial Class LocKategForm
         '
         Me.IDTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOC_CATEGORYBindingSource, "ID", True))
+        Me.IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOC_CATEGORYBindingSource, "ID", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IDTextBox.Enabled = False
         Me.IDTextBox.Location = New System.Drawing.Point(148, 30)
         Me.IDTextBox.Name = "IDTextBox"
@@ -202,7 +202,7 @@ Partial Class LocKategForm
         '
         Me.CodeTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOC_CATEGORYBindingSource, "code", True))
+        Me.CodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOC_CATEGORYBindingSource, "code", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CodeTextBox.Enabled = False
         Me.CodeTextBox.Location = New System.Drawing.Point(148, 56)
         Me.CodeTextBox.Name = "CodeTextBox"
@@ -213,7 +213,7 @@ Partial Class LocKategForm
         '
         Me.TitleTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TitleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOC_CATEGORYBindingSource, "title", True))
+        Me.TitleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOC_CATEGORYBindingSource, "title", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TitleTextBox.Location = New System.Drawing.Point(148, 82)
         Me.TitleTextBox.MaxLength = 500
         Me.TitleTextBox.Name = "TitleTextBox"
@@ -222,7 +222,7 @@ Partial Class LocKategForm
         '
         'CodeCategoryKMSZTextBox
         '
-        Me.CodeCategoryKMSZTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOC_CATEGORYBindingSource, "codeCategoryKMSZ", True))
+        Me.CodeCategoryKMSZTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOC_CATEGORYBindingSource, "codeCategoryKMSZ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CodeCategoryKMSZTextBox.Location = New System.Drawing.Point(148, 108)
         Me.CodeCategoryKMSZTextBox.Name = "CodeCategoryKMSZTextBox"
         Me.CodeCategoryKMSZTextBox.Size = New System.Drawing.Size(84, 20)

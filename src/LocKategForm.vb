@@ -14,6 +14,8 @@ Public Class LocKategForm
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.LOC_CATEGORYBindingSource.AddNew()
+        ' Mono's AddNew leaves Position on the old row; the new row is the last.
+        Me.LOC_CATEGORYBindingSource.MoveLast()
         ' The new GUID reaches the row only through the bound text box, when Validate and EndEdit
         ' run on save.
         Me.IDTextBox.Text = Guid.NewGuid.ToString

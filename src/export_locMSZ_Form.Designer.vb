@@ -135,6 +135,7 @@ Partial Class export_locMSZ_Form
         '
         'LOC_KL_MSZDataGridView
         '
+        Me.LOC_KL_MSZDataGridView.AllowUserToAddRows = False
         Me.LOC_KL_MSZDataGridView.AutoGenerateColumns = False
         Me.LOC_KL_MSZDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.LOC_KL_MSZDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.estimation})
@@ -151,6 +152,7 @@ Partial Class export_locMSZ_Form
         '
         'Loc_catDataGridView
         '
+        Me.Loc_catDataGridView.AllowUserToAddRows = False
         Me.Loc_catDataGridView.AutoGenerateColumns = False
         Me.Loc_catDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Loc_catDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19})
@@ -197,6 +199,7 @@ Partial Class export_locMSZ_Form
         '
         'LOC_sub_istFINDataGridView
         '
+        Me.LOC_sub_istFINDataGridView.AllowUserToAddRows = False
         Me.LOC_sub_istFINDataGridView.AutoGenerateColumns = False
         Me.LOC_sub_istFINDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.LOC_sub_istFINDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24})
@@ -243,6 +246,7 @@ Partial Class export_locMSZ_Form
         '
         'LOC_sub_territoriesDataGridView
         '
+        Me.LOC_sub_territoriesDataGridView.AllowUserToAddRows = False
         Me.LOC_sub_territoriesDataGridView.AutoGenerateColumns = False
         Me.LOC_sub_territoriesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.LOC_sub_territoriesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27})
@@ -277,6 +281,7 @@ Partial Class export_locMSZ_Form
         '
         'LOC_sub_NPADataGridView
         '
+        Me.LOC_sub_NPADataGridView.AllowUserToAddRows = False
         Me.LOC_sub_NPADataGridView.AutoGenerateColumns = False
         Me.LOC_sub_NPADataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.LOC_sub_NPADataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34})
