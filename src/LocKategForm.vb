@@ -16,8 +16,8 @@ Public Class LocKategForm
         Me.LOC_CATEGORYBindingSource.AddNew()
         ' Mono's AddNew leaves Position on the old row; the new row is the last.
         Me.LOC_CATEGORYBindingSource.MoveLast()
-        ' The new GUID reaches the row only through the bound text box, when Validate and EndEdit
-        ' run on save.
+        ' The new GUID reaches the row only through the bound text box; the text boxes write to
+        ' the row as they change, since Mono's EndEdit does not take their text.
         Me.IDTextBox.Text = Guid.NewGuid.ToString
 
     End Sub
