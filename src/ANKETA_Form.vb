@@ -302,6 +302,7 @@ Public Class ANKETA_Form
                     result = MessageBox.Show("Запрос успешно сформирован", "Готово", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     PostavTableAdapter1.UpdateNumberExport(id_postav)
+                    number_export = Format(Val(number_export) + 1, "00")
                 Else
                     Dim result2 As MsgBoxResult
 

@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Entry form for one insured person. The number is checked for duplicates within id_postav twice:
 ''' when the field loses focus and again on save.
 ''' </summary>
@@ -32,8 +32,8 @@ Public Class Add_anketa_form
                 ' Reload the rows for id_postav so the new record shows up.
                 ANKETA_Form.AnketaTableAdapter1.Fill(Me.DataSet.anketa, _
                                                      id_postav)
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
                 
             Catch ex As Exception
 

@@ -208,7 +208,7 @@ Partial Class Doc_Form
         Me.DocBindingNavigator.AddNewItem = Nothing
         Me.DocBindingNavigator.BindingSource = Me.DocBindingSource
         Me.DocBindingNavigator.CountItem = Nothing
-        Me.DocBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.DocBindingNavigator.DeleteItem = Nothing
         Me.DocBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorDeleteItem, Me.DocBindingNavigatorSaveItem})
         Me.DocBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.DocBindingNavigator.MoveFirstItem = Nothing
@@ -240,7 +240,7 @@ Partial Class Doc_Form
         '
         'Pas_seriaTextBox
         '
-        Me.Pas_seriaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "pas_seria", True))
+        Me.Pas_seriaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "pas_seria", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Pas_seriaTextBox.Location = New System.Drawing.Point(80, 6)
         Me.Pas_seriaTextBox.MaxLength = 4
         Me.Pas_seriaTextBox.Name = "Pas_seriaTextBox"
@@ -249,7 +249,7 @@ Partial Class Doc_Form
         '
         'Pas_nomerTextBox
         '
-        Me.Pas_nomerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "pas_nomer", True))
+        Me.Pas_nomerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "pas_nomer", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Pas_nomerTextBox.Location = New System.Drawing.Point(80, 32)
         Me.Pas_nomerTextBox.MaxLength = 6
         Me.Pas_nomerTextBox.Name = "Pas_nomerTextBox"
@@ -260,7 +260,7 @@ Partial Class Doc_Form
         '
         Me.Pas_kemTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Pas_kemTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "pas_kem", True))
+        Me.Pas_kemTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "pas_kem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Pas_kemTextBox.Location = New System.Drawing.Point(80, 84)
         Me.Pas_kemTextBox.MaxLength = 200
         Me.Pas_kemTextBox.Name = "Pas_kemTextBox"
@@ -269,7 +269,7 @@ Partial Class Doc_Form
         '
         'In_nomerTextBox
         '
-        Me.In_nomerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "in_nomer", True))
+        Me.In_nomerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "in_nomer", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.In_nomerTextBox.Location = New System.Drawing.Point(78, 8)
         Me.In_nomerTextBox.Name = "In_nomerTextBox"
         Me.In_nomerTextBox.Size = New System.Drawing.Size(200, 20)
@@ -279,7 +279,7 @@ Partial Class Doc_Form
         '
         Me.In_kemTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.In_kemTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "in_kem", True))
+        Me.In_kemTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "in_kem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.In_kemTextBox.Location = New System.Drawing.Point(78, 60)
         Me.In_kemTextBox.MaxLength = 200
         Me.In_kemTextBox.Name = "In_kemTextBox"
@@ -288,7 +288,7 @@ Partial Class Doc_Form
         '
         'Rogd_seriaTextBox
         '
-        Me.Rogd_seriaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "rogd_seria", True))
+        Me.Rogd_seriaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "rogd_seria", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Rogd_seriaTextBox.Location = New System.Drawing.Point(75, 6)
         Me.Rogd_seriaTextBox.Name = "Rogd_seriaTextBox"
         Me.Rogd_seriaTextBox.Size = New System.Drawing.Size(200, 20)
@@ -296,7 +296,7 @@ Partial Class Doc_Form
         '
         'Rogd_nomerTextBox
         '
-        Me.Rogd_nomerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "rogd_nomer", True))
+        Me.Rogd_nomerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "rogd_nomer", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Rogd_nomerTextBox.Location = New System.Drawing.Point(75, 32)
         Me.Rogd_nomerTextBox.Name = "Rogd_nomerTextBox"
         Me.Rogd_nomerTextBox.Size = New System.Drawing.Size(200, 20)
@@ -306,7 +306,7 @@ Partial Class Doc_Form
         '
         Me.Rogd_kemTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Rogd_kemTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "rogd_kem", True))
+        Me.Rogd_kemTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "rogd_kem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Rogd_kemTextBox.Location = New System.Drawing.Point(75, 84)
         Me.Rogd_kemTextBox.MaxLength = 200
         Me.Rogd_kemTextBox.Name = "Rogd_kemTextBox"
@@ -347,7 +347,7 @@ Partial Class Doc_Form
         '
         'Id_anketaTextBox
         '
-        Me.Id_anketaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "id_anketa", True))
+        Me.Id_anketaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "id_anketa", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Id_anketaTextBox.Location = New System.Drawing.Point(170, 84)
         Me.Id_anketaTextBox.Name = "Id_anketaTextBox"
         Me.Id_anketaTextBox.Size = New System.Drawing.Size(38, 20)

@@ -22,9 +22,11 @@ Public Class Doc_Form
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' The row is removed here rather than by the navigator, whose own handler Mono runs
+        ' after this one; the update then sends the deletion to the database.
+        Me.DocBindingSource.RemoveCurrent()
         Me.Validate()
         Me.DocBindingSource.EndEdit()
-        ' The navigator already removed the row; this sends the deletion to the database.
         Me.TableAdapterManager.UpdateAll(Me.FaktNaznDataSet)
         Me.Close()
     End Sub

@@ -241,7 +241,7 @@ Public Class Import_anketa_step_2_Form
                     Me.ProgressBar1.Value = i1
 
             End Select
-            kol = i1
+            kol = i1 + 1
         Next i1
         If err > 0 Then
             MessageBox.Show("Ошибка при импорте данных. Строка проигнорирована, описание ошибки записано в протокол ошибок " & My.Computer.FileSystem.CurrentDirectory & "\" & "import_error_log.CSV")
