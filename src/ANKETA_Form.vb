@@ -13,6 +13,7 @@ Public Class ANKETA_Form
     Private Sub ANKETA_Form_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             Me.Validate()
+            Me.AnketaDataGridView.EndEdit()
             Me.AnketaBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataSet)
         Catch ex As Exception
@@ -65,6 +66,9 @@ Public Class ANKETA_Form
     Private Sub AnketaBindingNavigatorSaveItem_Click_2(sender As Object, e As EventArgs) Handles AnketaBindingNavigatorSaveItem.Click
         Try
             Me.Validate()
+            ' Mono's Validate() does nothing, so it does not end the grid's edit. EndEdit commits a box
+            ' just ticked or unticked (or a cell just typed) before the save.
+            Me.AnketaDataGridView.EndEdit()
             Me.AnketaBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataSet)
         Catch ex As Exception
@@ -108,6 +112,7 @@ Public Class ANKETA_Form
         'Перед экспортом проверяем и сохраняем данные
         Try
             Me.Validate()
+            Me.AnketaDataGridView.EndEdit()
             Me.AnketaBindingSource.EndEdit()
             ' Saves pending grid edits so the anketa_vig query sees the current flags. Any save
             ' error is ignored and the export continues.
@@ -229,6 +234,7 @@ Public Class ANKETA_Form
         'Перед экспортом проверяем и сохраняем данные
         Try
             Me.Validate()
+            Me.AnketaDataGridView.EndEdit()
             Me.AnketaBindingSource.EndEdit()
             ' Same save-before-export step as the validation request; errors here are ignored too.
             Me.TableAdapterManager1.UpdateAll(Me.DataSet)

@@ -4761,7 +4761,7 @@ Partial Public Class DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddanketaRow(ByVal n As Long, ByVal SNILS As String, ByVal fa As String, ByVal im As String, ByVal ot As String, ByVal dr As Date, ByVal pol As String, ByVal gorod As String, ByVal raion As String, ByVal oblast As String, ByVal strana As String, ByVal ident As Long, ByVal verif As Long, ByVal vibor As Integer, ByVal id_postav As Long, ByVal vedom As String) As anketaRow
+        Public Overloads Function AddanketaRow(ByVal n As Long, ByVal SNILS As String, ByVal fa As String, ByVal im As String, ByVal ot As String, ByVal dr As Date, ByVal pol As String, ByVal gorod As String, ByVal raion As String, ByVal oblast As String, ByVal strana As String, ByVal ident As Boolean, ByVal verif As Boolean, ByVal vibor As Boolean, ByVal id_postav As Long, ByVal vedom As String) As anketaRow
             Dim rowanketaRow As anketaRow = CType(Me.NewRow,anketaRow)
             Dim columnValuesArray() As Object = New Object() {n, SNILS, fa, im, ot, dr, pol, gorod, raion, oblast, strana, ident, verif, vibor, id_postav, vedom}
             rowanketaRow.ItemArray = columnValuesArray
@@ -4835,11 +4835,11 @@ Partial Public Class DataSet
             MyBase.Columns.Add(Me.columnoblast)
             Me.columnstrana = New Global.System.Data.DataColumn("strana", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnstrana)
-            Me.columnident = New Global.System.Data.DataColumn("ident", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnident = New Global.System.Data.DataColumn("ident", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnident)
-            Me.columnverif = New Global.System.Data.DataColumn("verif", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnverif = New Global.System.Data.DataColumn("verif", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnverif)
-            Me.columnvibor = New Global.System.Data.DataColumn("vibor", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnvibor = New Global.System.Data.DataColumn("vibor", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvibor)
             Me.columnid_postav = New Global.System.Data.DataColumn("id_postav", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnid_postav)
@@ -7062,10 +7062,10 @@ Partial Public Class DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ident() As Long
+        Public Property ident() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableanketa.identColumn),Long)
+                    Return CType(Me(Me.tableanketa.identColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Значение для столбца 'ident' в таблице 'anketa' равно DBNull.", e)
                 End Try
@@ -7077,10 +7077,10 @@ Partial Public Class DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property verif() As Long
+        Public Property verif() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableanketa.verifColumn),Long)
+                    Return CType(Me(Me.tableanketa.verifColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Значение для столбца 'verif' в таблице 'anketa' равно DBNull.", e)
                 End Try
@@ -7092,10 +7092,10 @@ Partial Public Class DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property vibor() As Integer
+        Public Property vibor() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableanketa.viborColumn),Integer)
+                    Return CType(Me(Me.tableanketa.viborColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Значение для столбца 'vibor' в таблице 'anketa' равно DBNull.", e)
                 End Try

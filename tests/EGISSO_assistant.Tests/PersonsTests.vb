@@ -106,7 +106,7 @@ Public Class PersonsTests
             f.Close()
         Next
 
-        Assert.Equal(1L, anketa.GetData(1)(0).verif)
+        Assert.True(anketa.GetData(1)(0).verif)
         Assert.Equal({"000-000-000 00|СНИЛС НЕ НАЙДЕН"}, datat.Rows.Cast(Of DataRow)().Select(Function(r) r("Снилс") & "|" & r("Статус")).ToArray())
         Assert.StartsWith("000-000-000 00;", IO.File.ReadAllText(path & "_error_log.csv", Text.Encoding.GetEncoding(1251)))
     End Sub
@@ -127,6 +127,21 @@ Public Class PersonsTests
         Assert.Equal("3700", form.Pas_seriaTextBox.Text)
         form.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal(0L, CLng(TestDb.Scalar("SELECT count(*) FROM doc")))
+    End Sub
+
+    <Fact>
+    Public Sub PersonsFlagShowsTickedAndUntickingItSavesZero()
+        Supplier("112-233-445 95;ИВАНОВ;ИВАН;ИВАНОВИЧ;05.03.1980;М;КУРГАН")
+        Dim form As New ANKETA_Form()
+        form.Show()
+        Dim grid = form.AnketaDataGridView
+        Assert.Equal(Of Object)(True, grid("DataGridViewTextBoxColumn24", 0).FormattedValue)
+        ' A click on the vibor box (Mono toggles the box from the grid's OnCellContentClick), then Save.
+        grid.CurrentCell = grid("DataGridViewTextBoxColumn24", 0)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+        form.AnketaBindingNavigatorSaveItem.PerformClick()
+        form.Close()
+        Assert.Equal(1L, CLng(TestDb.Scalar("SELECT count(*) FROM anketa WHERE vibor = 0")))
     End Sub
 
 End Class
