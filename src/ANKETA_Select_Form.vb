@@ -61,7 +61,7 @@ Public Class ANKETA_Select_Form
         Try
             ' CStr throws on a database null, so a person without SNILS is still picked, with an
             ' empty number.
-            fakt_snils = CStr(AnketaDataGridView("snils", AnketaDataGridView.CurrentCell.RowIndex).Value)
+            fakt_snils = CStr(AnketaDataGridView("SNILS", AnketaDataGridView.CurrentCell.RowIndex).Value)
         Catch ex As Exception
             MessageBox.Show("Ошибка! Выбрано застрахованное лицо без СНИЛС.", "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             fakt_snils = ""

@@ -283,9 +283,9 @@ Public Class Export_FaktNazn_Form
                 writer.WriteEndElement()
                 writer.WriteString(vbCrLf)
 
-                writer.WriteElementString("af", "LMSZID", Nothing, FaktViewDataGridView.Item("LMSZID", i).Value)
+                writer.WriteElementString("af", "LMSZID", Nothing, FaktViewDataGridView.Item("lmszid", i).Value)
                 writer.WriteString(vbCrLf)
-                writer.WriteElementString("af", "categoryID", Nothing, FaktViewDataGridView.Item("categoryID", i).Value)
+                writer.WriteElementString("af", "categoryID", Nothing, FaktViewDataGridView.Item("categoryid", i).Value)
                 writer.WriteString(vbCrLf)
                 writer.WriteElementString("af", "decision_date", Nothing, Format((FaktViewDataGridView.Item("decision_date", i).Value), "yyyy-MM-dd"))
                 writer.WriteString(vbCrLf)

@@ -128,9 +128,9 @@ Public Class Export_FaktNazn_csv_Form
                     Next
                 End If
                 'LMSZ
-                LMSZID = FaktViewDataGridView.Item("LMSZID", i).Value
+                LMSZID = FaktViewDataGridView.Item("lmszid", i).Value
                 'категория МСЗ
-                categoryID = FaktViewDataGridView.Item("categoryID", i).Value
+                categoryID = FaktViewDataGridView.Item("categoryid", i).Value
                 decision_date = Format(FaktViewDataGridView.Item("decision_date", i).Value, "yyyy-MM-dd")
                 dateStart = Format(FaktViewDataGridView.Item("dateStart", i).Value, "yyyy-MM-dd")
                 ' A missing end date is written as an empty field.

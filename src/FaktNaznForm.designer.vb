@@ -1009,7 +1009,7 @@ Partial Class FaktNaznForm
         '
         'FormCodeTextBox
         '
-        Me.FormCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "formCode", True))
+        Me.FormCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "formCode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.FormCodeTextBox.Enabled = False
         Me.FormCodeTextBox.Location = New System.Drawing.Point(245, 20)
         Me.FormCodeTextBox.Name = "FormCodeTextBox"
@@ -1046,7 +1046,7 @@ Partial Class FaktNaznForm
         '
         'MaesuryCodeTextBox
         '
-        Me.MaesuryCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "maesuryCode", True))
+        Me.MaesuryCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "maesuryCode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MaesuryCodeTextBox.Enabled = False
         Me.MaesuryCodeTextBox.Location = New System.Drawing.Point(245, 72)
         Me.MaesuryCodeTextBox.Name = "MaesuryCodeTextBox"
@@ -1055,7 +1055,7 @@ Partial Class FaktNaznForm
         '
         'MonetizationCheckBox
         '
-        Me.MonetizationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Fakt_naznBindingSource, "monetization", True))
+        Me.MonetizationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Fakt_naznBindingSource, "monetization", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
         Me.MonetizationCheckBox.Location = New System.Drawing.Point(503, 15)
         Me.MonetizationCheckBox.Name = "MonetizationCheckBox"
         Me.MonetizationCheckBox.Size = New System.Drawing.Size(38, 24)
@@ -1081,7 +1081,7 @@ Partial Class FaktNaznForm
         '
         Me.CriteriaTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CriteriaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "dateFinish", True))
+        Me.CriteriaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "criteria", True))
         Me.CriteriaTextBox.Location = New System.Drawing.Point(11, 62)
         Me.CriteriaTextBox.MaxLength = 500
         Me.CriteriaTextBox.Multiline = True
@@ -1091,7 +1091,7 @@ Partial Class FaktNaznForm
         '
         'UsingSignCheckBox
         '
-        Me.UsingSignCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Fakt_naznBindingSource, "usingSign", True))
+        Me.UsingSignCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Fakt_naznBindingSource, "usingSign", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
         Me.UsingSignCheckBox.Location = New System.Drawing.Point(271, 19)
         Me.UsingSignCheckBox.Name = "UsingSignCheckBox"
         Me.UsingSignCheckBox.Size = New System.Drawing.Size(31, 24)
@@ -1160,7 +1160,7 @@ Partial Class FaktNaznForm
         '
         'LMSZIDTextBox
         '
-        Me.LMSZIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "LMSZID", True))
+        Me.LMSZIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "LMSZID", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LMSZIDTextBox.Enabled = False
         Me.LMSZIDTextBox.Location = New System.Drawing.Point(148, 11)
         Me.LMSZIDTextBox.Name = "LMSZIDTextBox"
@@ -1169,7 +1169,7 @@ Partial Class FaktNaznForm
         '
         'CategoryIDTextBox
         '
-        Me.CategoryIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "categoryID", True))
+        Me.CategoryIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "categoryID", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CategoryIDTextBox.Enabled = False
         Me.CategoryIDTextBox.Location = New System.Drawing.Point(148, 37)
         Me.CategoryIDTextBox.Name = "CategoryIDTextBox"
@@ -1509,7 +1509,7 @@ Partial Class FaktNaznForm
         'Id_anketaTextBox
         '
         Me.Id_anketaTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Id_anketaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RecipientBindingSource, "id_anketa", True))
+        Me.Id_anketaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RecipientBindingSource, "id_anketa", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Id_anketaTextBox.Location = New System.Drawing.Point(367, 78)
         Me.Id_anketaTextBox.Name = "Id_anketaTextBox"
         Me.Id_anketaTextBox.Size = New System.Drawing.Size(21, 20)
@@ -1518,7 +1518,7 @@ Partial Class FaktNaznForm
         'Id_faktTextBox
         '
         Me.Id_faktTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Id_faktTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RecipientBindingSource, "id_fakt", True))
+        Me.Id_faktTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RecipientBindingSource, "id_fakt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Id_faktTextBox.Location = New System.Drawing.Point(367, 78)
         Me.Id_faktTextBox.Name = "Id_faktTextBox"
         Me.Id_faktTextBox.Size = New System.Drawing.Size(21, 20)
@@ -1594,7 +1594,7 @@ Partial Class FaktNaznForm
         'Kod_postTextBox
         '
         Me.Kod_postTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Kod_postTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "kod_post", True))
+        Me.Kod_postTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "kod_post", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Kod_postTextBox.Location = New System.Drawing.Point(367, 80)
         Me.Kod_postTextBox.Name = "Kod_postTextBox"
         Me.Kod_postTextBox.Size = New System.Drawing.Size(21, 20)
@@ -1603,7 +1603,7 @@ Partial Class FaktNaznForm
         'IdTextBox
         '
         Me.IdTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "id", True))
+        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fakt_naznBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdTextBox.Location = New System.Drawing.Point(367, 80)
         Me.IdTextBox.Name = "IdTextBox"
         Me.IdTextBox.Size = New System.Drawing.Size(21, 20)

@@ -67,6 +67,7 @@ Partial Class Select_MSZ_Form
         '
         'LOC_KL_MSZDataGridView
         '
+        Me.LOC_KL_MSZDataGridView.AllowUserToAddRows = False
         Me.LOC_KL_MSZDataGridView.AutoGenerateColumns = False
         Me.LOC_KL_MSZDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.LOC_KL_MSZDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.Выбрать, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})

@@ -15,7 +15,7 @@ Public Class Select_MSZ_Form
     End Sub
 
     Private Sub Select_MSZ_Form_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' Loads only rows for global_kod_postav.
-        Me.LOC_KL_MSZTableAdapter.Fill(Me.LocMSZ_DataSet.LOC_KL_MSZ, global_kod_postav)
+        ' Loads only the measures of the chosen supplier (p2 holds its id_postav).
+        Me.LOC_KL_MSZTableAdapter.Fill(Me.LocMSZ_DataSet.LOC_KL_MSZ, id_postav)
     End Sub
 End Class
