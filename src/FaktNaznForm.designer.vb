@@ -1308,7 +1308,7 @@ Partial Class FaktNaznForm
         '
         'DrDateTimePicker1
         '
-        Me.DrDateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ReasonViewBindingSource, "dr", True))
+        Me.DrDateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ReasonViewBindingSource, "dr", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.DateTimePicker.MinimumDateTime))
         Me.DrDateTimePicker1.Enabled = False
         Me.DrDateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DrDateTimePicker1.Location = New System.Drawing.Point(103, 114)
@@ -1383,7 +1383,7 @@ Partial Class FaktNaznForm
         '
         'Pas_dateDateTimePicker
         '
-        Me.Pas_dateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ReasonViewBindingSource, "pas_date", True))
+        Me.Pas_dateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ReasonViewBindingSource, "pas_date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.DateTimePicker.MinimumDateTime))
         Me.Pas_dateDateTimePicker.Enabled = False
         Me.Pas_dateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Pas_dateDateTimePicker.Location = New System.Drawing.Point(81, 58)
@@ -1441,7 +1441,7 @@ Partial Class FaktNaznForm
         '
         'Rogd_dateDateTimePicker
         '
-        Me.Rogd_dateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ReasonViewBindingSource, "rogd_date", True))
+        Me.Rogd_dateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ReasonViewBindingSource, "rogd_date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.DateTimePicker.MinimumDateTime))
         Me.Rogd_dateDateTimePicker.Enabled = False
         Me.Rogd_dateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Rogd_dateDateTimePicker.Location = New System.Drawing.Point(75, 58)
@@ -1498,7 +1498,7 @@ Partial Class FaktNaznForm
         '
         'In_dateDateTimePicker
         '
-        Me.In_dateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ReasonViewBindingSource, "in_date", True))
+        Me.In_dateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ReasonViewBindingSource, "in_date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.DateTimePicker.MinimumDateTime))
         Me.In_dateDateTimePicker.Enabled = False
         Me.In_dateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.In_dateDateTimePicker.Location = New System.Drawing.Point(148, 32)

@@ -12,9 +12,9 @@ Public Class FaktNaznForm
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         If ANKETA_Select_Form.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' A recipient row is added only when none is bound yet, so picking again overwrites
-            ' the existing one.
-            If Id_anketaTextBox.Text = "" Then
+            ' A recipient row is added only when none is bound yet (Добавить binds one with the
+            ' fact id), so picking again overwrites the existing one.
+            If Id_faktTextBox.Text = "" Then
                 Try
                     Me.RecipientBindingSource.AddNew()
                 Catch ex As Exception
@@ -73,10 +73,12 @@ Public Class FaktNaznForm
             MessageBox.Show("Ошибка сохранения! Не заполнены обязательные поля.", "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
         ' The refill runs whether or not the save succeeded. With ClearBeforeFill set, rows left
-        ' unsaved are dropped from the table.
+        ' unsaved are dropped from the table. recipient is refilled too, so a saved recipient
+        ' carries its database id and can be deleted in the same session.
         Me.Fakt_naznTableAdapter.Fill(Me.FaktNaznDataSet.Fakt_nazn, global_kod_postav)
         FaktViewTableAdapter.Fill(FaktNaznDataSet.FaktView, global_kod_postav)
         ReasonViewTableAdapter.Fill(FaktNaznDataSet.ReasonView)
+        Me.RecipientTableAdapter.Fill(Me.FaktNaznDataSet.recipient)
         Me.FaktViewBindingSource.Position = pozicia
 
     End Sub
