@@ -226,11 +226,11 @@ Public Class Export_FaktNazn_Form
 
                         ' For related persons a document counts as present only when its number is
                         ' neither null nor an empty string.
-                        If (Not IsDBNull(ReasonViewDataGridView.Item("pas_nomer2", j).Value)) And
-                            (ReasonViewDataGridView.Item("pas_nomer2", j).Value) <> "" Or (Not IsDBNull(ReasonViewDataGridView.Item("in_nomer2", j).Value)) And (ReasonViewDataGridView.Item("in_nomer2", j).Value) <> "" Or (Not IsDBNull(ReasonViewDataGridView.Item("rogd_nomer2", j).Value)) And (ReasonViewDataGridView.Item("rogd_nomer2", j).Value) <> "" Then
+                        If (Not IsDBNull(ReasonViewDataGridView.Item("pas_nomer2", j).Value)) AndAlso
+                            (ReasonViewDataGridView.Item("pas_nomer2", j).Value) <> "" Or (Not IsDBNull(ReasonViewDataGridView.Item("in_nomer2", j).Value)) AndAlso (ReasonViewDataGridView.Item("in_nomer2", j).Value) <> "" Or (Not IsDBNull(ReasonViewDataGridView.Item("rogd_nomer2", j).Value)) AndAlso (ReasonViewDataGridView.Item("rogd_nomer2", j).Value) <> "" Then
                             writer.WriteStartElement("prsn", "IdentityDoc", Nothing)
                             writer.WriteString(vbCrLf)
-                            If (Not IsDBNull(ReasonViewDataGridView.Item("pas_nomer2", j).Value)) And (ReasonViewDataGridView.Item("pas_nomer2", j).Value) <> "" Then
+                            If (Not IsDBNull(ReasonViewDataGridView.Item("pas_nomer2", j).Value)) AndAlso (ReasonViewDataGridView.Item("pas_nomer2", j).Value) <> "" Then
                                 writer.WriteStartElement("smev", "PassportRF", Nothing)
                                 writer.WriteString(vbCrLf)
                                 writer.WriteElementString("smev", "Series", Nothing, ReasonViewDataGridView.Item("pas_seria2", j).Value)
@@ -244,7 +244,7 @@ Public Class Export_FaktNazn_Form
                                 writer.WriteEndElement()
                                 writer.WriteString(vbCrLf)
                             End If
-                            If (Not IsDBNull(ReasonViewDataGridView.Item("in_nomer2", j).Value)) And (ReasonViewDataGridView.Item("in_nomer2", j).Value) <> "" Then
+                            If (Not IsDBNull(ReasonViewDataGridView.Item("in_nomer2", j).Value)) AndAlso (ReasonViewDataGridView.Item("in_nomer2", j).Value) <> "" Then
                                 writer.WriteStartElement("smev", "ForeignPassport", Nothing)
                                 writer.WriteString(vbCrLf)
                                 writer.WriteElementString("smev", "Number", Nothing, ReasonViewDataGridView.Item("in_nomer2", j).Value)
@@ -256,7 +256,7 @@ Public Class Export_FaktNazn_Form
                                 writer.WriteEndElement()
                                 writer.WriteString(vbCrLf)
                             End If
-                            If (Not IsDBNull(ReasonViewDataGridView.Item("rogd_nomer2", j).Value)) And (ReasonViewDataGridView.Item("rogd_nomer2", j).Value) <> "" Then
+                            If (Not IsDBNull(ReasonViewDataGridView.Item("rogd_nomer2", j).Value)) AndAlso (ReasonViewDataGridView.Item("rogd_nomer2", j).Value) <> "" Then
                                 writer.WriteStartElement("smev", "BirthCertificate", Nothing)
                                 writer.WriteString(vbCrLf)
                                 writer.WriteElementString("smev", "Series", Nothing, ReasonViewDataGridView.Item("rogd_seria2", j).Value)

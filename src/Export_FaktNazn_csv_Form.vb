@@ -85,21 +85,21 @@ Public Class Export_FaktNazn_csv_Form
                 ' Documents are checked in the order Russian passport, birth certificate, foreign
                 ' passport. Each one found overwrites dokument_pr, so the last one present wins.
                 ' If none is present, the field stays empty.
-                If Not IsDBNull(FaktViewDataGridView.Item("pas_nomer", i).Value) And FaktViewDataGridView.Item("pas_nomer", i).Value <> "" Then
+                If Not IsDBNull(FaktViewDataGridView.Item("pas_nomer", i).Value) AndAlso FaktViewDataGridView.Item("pas_nomer", i).Value <> "" Then
                     pas_as_str = "Паспорт РФ: " & FaktViewDataGridView.Item("pas_seria", i).Value
                     nomer = FaktViewDataGridView.Item("pas_nomer", i).Value
                     data_vyd = Format(FaktViewDataGridView.Item("pas_date", i).Value, "yyyy-MM-dd")
                     kem = FaktViewDataGridView.Item("pas_organ", i).Value
                     dokument_pr = "Паспорт РФ: " & pas_as_str & " №" & nomer & " выдан " & data_vyd & " " & kem
                 End If
-                If Not IsDBNull(FaktViewDataGridView.Item("rogd_nomer", i).Value) And FaktViewDataGridView.Item("rogd_nomer", i).Value <> "" Then
+                If Not IsDBNull(FaktViewDataGridView.Item("rogd_nomer", i).Value) AndAlso FaktViewDataGridView.Item("rogd_nomer", i).Value <> "" Then
                     vid_dok_str = "Св. о рожд: " & FaktViewDataGridView.Item("rogd_seria", i).Value
                     nomer2 = FaktViewDataGridView.Item("rogd_nomer", i).Value
                     data_vyd2 = Format(FaktViewDataGridView.Item("rogd_date", i).Value, "yyyy-MM-dd")
                     kem2 = FaktViewDataGridView.Item("rogd_organ", i).Value
                     dokument_pr = "Свид. о рожд.: " & vid_dok_str & " №" & nomer2 & " выдан " & data_vyd2 & " " & kem2
                 End If
-                If Not IsDBNull(FaktViewDataGridView.Item("in_nomer", i).Value) And FaktViewDataGridView.Item("in_nomer", i).Value <> "" Then
+                If Not IsDBNull(FaktViewDataGridView.Item("in_nomer", i).Value) AndAlso FaktViewDataGridView.Item("in_nomer", i).Value <> "" Then
                     seria = "Паспорт ин. гр.: " & FaktViewDataGridView.Item("in_nomer", i).Value
                     data_vyd = Format(FaktViewDataGridView.Item("in_date", i).Value, "yyyy-MM-dd")
                     kem = FaktViewDataGridView.Item("in_organ", i).Value
