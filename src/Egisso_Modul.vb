@@ -56,6 +56,10 @@ Module Egisso_Modul
             Next
         Else
             ReDim Preserve cells(grid.ColumnCount - 1)
+            ' An empty cell is left without a value, as the import forms test empty cells with Is Nothing.
+            For i = 0 To cells.Length - 1
+                If CStr(cells(i)) = "" Then cells(i) = Nothing
+            Next
             grid.Rows.Add(cells)
         End If
     End Sub

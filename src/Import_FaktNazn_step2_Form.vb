@@ -93,8 +93,6 @@ Public Class Import_FaktNazn_step2_Form
         Dim k As Integer
         'цикл перечисления строк
         For row_index = 0 To DataGridView1.RowCount - 1
-            'счетчик строк
-            i_s = i_s + 1
             ii = ii + 1
             ' One GUID per row ties the fakt_nazn row to its recipient and reason rows.
             Dim id = System.Guid.NewGuid()
@@ -254,7 +252,10 @@ Public Class Import_FaktNazn_step2_Form
             Else
                 ' Rows are sent as multi-row INSERT statements of up to 100 rows. A counter value
                 ' of 1 opens new statements, other values append a tuple, and 100 appends, flushes
-                ' and resets the counter so the next row opens fresh statements.
+                ' and resets the counter so the next row opens fresh statements. Only rows kept
+                ' are counted, so a skipped row never opens or joins a statement.
+                'счетчик строк
+                i_s = i_s + 1
                 Select Case i_s
                     Case 1
                         next_string_3 = "insert into fakt_nazn(id, lmszid, categoryID, decision_date, dateStart, dateFinish, usingSign, criteria, formCode, amount, maesuryCode, monetization, content, comment, kod_post) values('" & _
@@ -321,8 +322,9 @@ Public Class Import_FaktNazn_step2_Form
 
             End If
 1:
-            ' The final partial batch is flushed on the last grid row, whatever the counter holds.
-            If row_index = DataGridView1.RowCount - 1 Then
+            ' The final partial batch is flushed on the last grid row, skipped or not, when the
+            ' counter shows rows not yet sent.
+            If row_index = DataGridView1.RowCount - 1 And i_s > 0 Then
                 insert_zapros(next_string_3, next_string)
                 insert_zapros(next_string_2, next_string)
                 insert_zapros(next_str, next_string)
