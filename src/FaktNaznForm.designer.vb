@@ -1055,7 +1055,7 @@ Partial Class FaktNaznForm
         '
         'MonetizationCheckBox
         '
-        Me.MonetizationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Fakt_naznBindingSource, "monetization", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
+        Me.MonetizationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fakt_naznBindingSource, "monetization", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MonetizationCheckBox.Location = New System.Drawing.Point(503, 15)
         Me.MonetizationCheckBox.Name = "MonetizationCheckBox"
         Me.MonetizationCheckBox.Size = New System.Drawing.Size(38, 24)
@@ -1091,7 +1091,7 @@ Partial Class FaktNaznForm
         '
         'UsingSignCheckBox
         '
-        Me.UsingSignCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Fakt_naznBindingSource, "usingSign", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
+        Me.UsingSignCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fakt_naznBindingSource, "usingSign", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.UsingSignCheckBox.Location = New System.Drawing.Point(271, 19)
         Me.UsingSignCheckBox.Name = "UsingSignCheckBox"
         Me.UsingSignCheckBox.Size = New System.Drawing.Size(31, 24)
