@@ -136,7 +136,7 @@ Namespace FaktNaznDataSetTableAdapters
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM ""main"".""recipient"" WHERE ((""id"" = :Original_id) AND (""id_fakt"" "& _ 
                 "= :Original_id_fakt) AND ((:IsNull_snils = 1 AND ""snils"" IS NULL) OR (""snils"" ="& _ 
-                " :Original_snils)) AND (""id_anketa"" = :Original_id_anketa))"
+                " :Original_snils)) AND ((:IsNull_id_anketa = 1 AND ""id_anketa"" IS NULL) OR (""id_anketa"" = :Original_id_anketa)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.Devart.Data.SQLite.SQLiteParameter = New Global.Devart.Data.SQLite.SQLiteParameter()
             param.ParameterName = "Original_id"
@@ -168,6 +168,15 @@ Namespace FaktNaznDataSetTableAdapters
             param.IsNullable = true
             param.SourceColumn = "snils"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_id_anketa"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Int
+            param.IsNullable = true
+            param.SourceColumn = "id_anketa"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.Devart.Data.SQLite.SQLiteParameter()
             param.ParameterName = "Original_id_anketa"
@@ -315,7 +324,7 @@ Namespace FaktNaznDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
-        Public Overloads Overridable Function Delete(ByVal Original_id As Global.System.Nullable(Of Long), ByVal Original_id_fakt As String, ByVal Original_snils As String, ByVal Original_id_anketa As Long) As Integer
+        Public Overloads Overridable Function Delete(ByVal Original_id As Global.System.Nullable(Of Long), ByVal Original_id_fakt As String, ByVal Original_snils As String, ByVal Original_id_anketa As Global.System.Nullable(Of Long)) As Integer
             If (Original_id.HasValue = true) Then
                 CType(Me.Adapter.DeleteCommand.Parameters(0),Global.Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_id.Value,Long)
             Else
@@ -333,7 +342,13 @@ Namespace FaktNaznDataSetTableAdapters
                 CType(Me.Adapter.DeleteCommand.Parameters(2),Global.Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
                 CType(Me.Adapter.DeleteCommand.Parameters(3),Global.Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_snils,String)
             End If
-            CType(Me.Adapter.DeleteCommand.Parameters(4),Global.Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_id_anketa,Long)
+            If (Original_id_anketa.HasValue = true) Then
+                CType(Me.Adapter.DeleteCommand.Parameters(4),Global.Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
+                CType(Me.Adapter.DeleteCommand.Parameters(5),Global.Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_id_anketa.Value,Long)
+            Else
+                CType(Me.Adapter.DeleteCommand.Parameters(4),Global.Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
+                CType(Me.Adapter.DeleteCommand.Parameters(5),Global.Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+            End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
             If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then

@@ -150,4 +150,17 @@ Public Class FactsTests
         Assert.Equal("1;2", TestDb.Scalar("select group_concat(id_anketa, ';') from recipient"))
     End Sub
 
+    ' An imported recipient whose SNILS matches no person keeps a null id_anketa; deleting its fact must still work.
+    <Fact>
+    Public Sub RecipientWithoutPersonIsDeleted()
+        TestDb.Fresh()
+        TestDb.Scalar("insert into recipient (id_fakt, snils) values ('fakt-1', '123-456-789 00')")
+        Dim ds As New FaktNaznDataSet()
+        Dim recipients As New FaktNaznDataSetTableAdapters.recipientTableAdapter()
+        recipients.Fill(ds.recipient)
+        ds.recipient(0).Delete()
+        Assert.Equal(1, recipients.Update(ds.recipient))
+        Assert.Equal(0L, TestDb.Scalar("select count(*) from recipient"))
+    End Sub
+
 End Class
