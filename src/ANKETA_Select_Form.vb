@@ -77,4 +77,9 @@ Public Class ANKETA_Select_Form
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
+
+    Private Sub AnketaDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles AnketaDataGridView.CellFormatting
+        ' Mono leaves the column's link text off the cells it makes for new rows.
+        If e.ColumnIndex = Column2.Index Then e.Value = Column2.Text
+    End Sub
 End Class

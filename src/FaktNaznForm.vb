@@ -204,4 +204,8 @@ Public Class FaktNaznForm
         Export_FaktNazn_csv_Form.Show()
     End Sub
 
+    Private Sub FaktViewDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles FaktViewDataGridView.CellFormatting
+        ' Mono leaves the column's link text off the cells it makes for new rows.
+        If e.ColumnIndex = Column1.Index Then e.Value = Column1.Text
+    End Sub
 End Class

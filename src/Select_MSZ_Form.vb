@@ -18,4 +18,9 @@ Public Class Select_MSZ_Form
         ' Loads only the measures of the chosen supplier (p2 holds its id_postav).
         Me.LOC_KL_MSZTableAdapter.Fill(Me.LocMSZ_DataSet.LOC_KL_MSZ, id_postav)
     End Sub
+
+    Private Sub LOC_KL_MSZDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles LOC_KL_MSZDataGridView.CellFormatting
+        ' Mono leaves the column's link text off the cells it makes for new rows.
+        If e.ColumnIndex = Выбрать.Index Then e.Value = Выбрать.Text
+    End Sub
 End Class

@@ -19,4 +19,9 @@ Public Class Select_Rubricator_Form
         Dim search As String = Replace(Trim(TextBox1.Text), "'", "''")
         Kl_rubricatorBindingSource.Filter = "kod like '*" & search & "*' or name like '*" & search & "*'"
     End Sub
+
+    Private Sub Kl_rubricatorDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles Kl_rubricatorDataGridView.CellFormatting
+        ' Mono leaves the column's link text off the cells it makes for new rows.
+        If e.ColumnIndex = Column1.Index Then e.Value = Column1.Text
+    End Sub
 End Class

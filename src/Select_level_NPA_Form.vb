@@ -11,4 +11,9 @@ Public Class Select_level_NPA_Form
         select_level_NPA = CStr(Kl_spr_urovenDataGridView.Item(1, Kl_spr_urovenDataGridView.CurrentCell.RowIndex).Value)
         Me.Close()
     End Sub
+
+    Private Sub Kl_spr_urovenDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles Kl_spr_urovenDataGridView.CellFormatting
+        ' Mono leaves the column's link text off the cells it makes for new rows.
+        If e.ColumnIndex = Column1.Index Then e.Value = Column1.Text
+    End Sub
 End Class

@@ -29,4 +29,9 @@ Public Class Select_local_cat_FAKTForm
         LOC_CATEGORYTableAdapter.Fill(LocMSZ_DataSet.LOC_CATEGORY)
 
     End Sub
+
+    Private Sub LOC_CATEGORYDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles LOC_CATEGORYDataGridView.CellFormatting
+        ' Mono leaves the column's link text off the cells it makes for new rows.
+        If e.ColumnIndex = Column1.Index Then e.Value = Column1.Text
+    End Sub
 End Class

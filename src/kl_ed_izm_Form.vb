@@ -11,4 +11,9 @@ Public Class kl_ed_izm_Form
         select_ed_izm = CStr(Kl_ed_izmDataGridView.Item("Kod", Kl_ed_izmDataGridView.CurrentRow.Index).Value)
         Me.Close()
     End Sub
+
+    Private Sub Kl_ed_izmDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles Kl_ed_izmDataGridView.CellFormatting
+        ' Mono leaves the column's link text off the cells it makes for new rows.
+        If e.ColumnIndex = Column1.Index Then e.Value = Column1.Text
+    End Sub
 End Class

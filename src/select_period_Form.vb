@@ -11,4 +11,9 @@ Public Class select_period_Form
         Kl_period_pred = CStr(Kl_period_predDataGridView.Item(1, Kl_period_predDataGridView.CurrentCell.RowIndex).Value)
         Me.Close()
     End Sub
+
+    Private Sub Kl_period_predDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles Kl_period_predDataGridView.CellFormatting
+        ' Mono leaves the column's link text off the cells it makes for new rows.
+        If e.ColumnIndex = Column1.Index Then e.Value = Column1.Text
+    End Sub
 End Class

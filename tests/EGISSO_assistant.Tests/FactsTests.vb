@@ -163,4 +163,19 @@ Public Class FactsTests
         Assert.Equal(0L, TestDb.Scalar("select count(*) from recipient"))
     End Sub
 
+    <Fact>
+    Public Sub PickerShowsItsLinkAndPickingSetsTheCode()
+        TestDb.Fresh()
+        TestDb.Scalar("insert into kl_forma(kod, Name) values('01', 'а'), ('02', 'б')")
+        Dim picker As New Select_codeProvision_Form()
+        picker.Show()
+        Application.DoEvents()
+        Dim link = picker.Kl_formaDataGridView.Item(0, 1)
+        Assert.Equal("Выбрать", CStr(link.FormattedValue))
+        Assert.True(link.ContentBounds.Width > 0)
+        picker.Kl_formaDataGridView.CurrentCell = link
+        picker.GetType().GetMethod("Kl_formaDataGridView_CellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(picker, {picker.Kl_formaDataGridView, New DataGridViewCellEventArgs(0, 1)})
+        Assert.Equal("02", select_form)
+    End Sub
+
 End Class

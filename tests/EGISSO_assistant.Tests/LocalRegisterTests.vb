@@ -88,9 +88,11 @@ Public Class LocalRegisterTests
         Dim dir = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
         Dim good = IO.Path.Combine(dir, "0451_10.05.I_001.XML")
         Using closer = DialogCloser()
-            Call New Kontrol_Kategory_Form().Show()
+            Dim kontrol As New Kontrol_Kategory_Form()
+            kontrol.Show()
             Global.EGISSO_assistant.My.MyProject.Forms.export_locMSZ_Form.vig(good)
             Global.EGISSO_assistant.My.MyProject.Forms.export_locMSZ_Form.Close()
+            kontrol.Dispose()
         End Using
         Assert.Equal(2, Xml.Linq.XDocument.Load(good).Descendants("{urn://egisso-ru/types/local-MSZ/1.0.3}localCategory").Count())
 
