@@ -1,5 +1,6 @@
 ' The fact jobs run through their own forms, with supplier 1 (code 0101.000001) chosen.
 Public Class FactsTests
+    Implements IDisposable
 
     Private Shared Sub ChooseSupplier()
         TestDb.Fresh()
@@ -12,7 +13,8 @@ Public Class FactsTests
     End Sub
 
     ' Modal windows are answered as they open: the person picker picks its first row, file dialogs are
-    ' cancelled, message boxes closed with their captions kept. One timer serves every test.
+    ' cancelled, message boxes closed with their captions kept. The timer runs until the test ends: left
+    ' running, it would close the dialogs that other classes' tests answer.
     Private Shared captions As New List(Of String)
     Private Shared answering As Timer
 
@@ -35,6 +37,11 @@ Public Class FactsTests
         answering.Start()
         Return captions
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If answering IsNot Nothing Then answering.Dispose()
+        answering = Nothing
+    End Sub
 
     Private Shared Sub Handler(target As Object, name As String, ParamArray args As Object())
         target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)

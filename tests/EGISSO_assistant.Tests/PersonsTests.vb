@@ -1,5 +1,24 @@
 Public Class PersonsTests
 
+    ' Runs action while a timer answers every modal window it opens with OK: Mono's file picker by its Open
+    ' button (taking the file name set beforehand), the folder picker and message boxes by their result.
+    Private Shared Sub AnsweringDialogs(action As Action)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToArray()
+                                           Dim open = Buttons(f).FirstOrDefault(Function(b) b.Text = "Open")
+                                           If open IsNot Nothing Then open.PerformClick() Else f.DialogResult = DialogResult.OK
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+    End Sub
+
+    Private Shared Function Buttons(c As Control) As IEnumerable(Of Button)
+        Return c.Controls.OfType(Of Button)().Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) Buttons(x)))
+    End Function
+
     ' A fresh database with the chosen supplier 045 / 1234.567890, export number 07, and its persons.
     Private Shared Function Supplier(ParamArray persons As String()) As DataSetTableAdapters.anketaTableAdapter
         TestDb.Fresh()
@@ -17,6 +36,31 @@ Public Class PersonsTests
     Private Shared Function Folder() As String
         Return Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
     End Function
+
+    <Fact>
+    Public Sub RequestFilesPassReqXsdAndEachExportTakesTheNextNumber()
+        Supplier("112-233-445 95;ИВАНОВ;ИВАН;ИВАНОВИЧ;05.03.1980;М;КУРГАН", "222-333-444 05;ПЕТРОВА;МАРИЯ;;12.07.1975;Ж;")
+        Dim dir = Folder()
+        Dim form As New ANKETA_Form()
+        form.Show()
+        form.FolderBrowserDialog1.SelectedPath = dir
+        AnsweringDialogs(Sub() form.ЭкспортОтмеченныхВЗапросНаВАЛИДАЦИЮToolStripMenuItem.PerformClick())
+        AnsweringDialogs(Sub() form.ЭкспорртОтмеченныхВЗапросНаИДЕНТИФИКАЦИЮToolStripMenuItem.PerformClick())
+        AnsweringDialogs(Sub() form.ЭкспорртОтмеченныхВЗапросНаИДЕНТИФИКАЦИЮToolStripMenuItem.PerformClick())
+        form.Close()
+
+        Assert.Equal({"IDENTIFICATION-REQ-045-1234-08-001.xml", "IDENTIFICATION-REQ-045-1234-09-001.xml", "VALIDATION-REQ-045-1234-07-001.xml"},
+                     Directory.GetFiles(dir).Select(Function(x) IO.Path.GetFileName(x)).OrderBy(Function(x) x, StringComparer.Ordinal).ToArray())
+        Assert.Equal("10", number_export)
+        Assert.Equal(10L, CLng(TestDb.Scalar("SELECT number_export FROM Postav")))
+
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "req.xsd"), IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Check_Form).Assembly.Location), "req.xsd"), True)
+        Dim check As New Check_Form()
+        For Each f In Directory.GetFiles(dir)
+            If IO.Path.GetFileName(f).StartsWith("VALIDATION") Then check.valid(f) Else check.ident(f)
+            Assert.False(IO.File.Exists(f & "_.protokol"), IO.Path.GetFileName(f))
+        Next
+    End Sub
 
     <Fact>
     Public Sub PersonImportOfACsvReportsEveryRowLoaded()
@@ -45,6 +89,27 @@ Public Class PersonsTests
                      saved.Select(Function(r) r.SNILS & "|" & r.fa & "|" & r.vedom).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub ValidationAnswerSetsVerifAndAnUnknownIdLandsInTheFailedList()
+        Dim anketa = Supplier("112-233-445 95;ИВАНОВ;ИВАН;ИВАНОВИЧ;05.03.1980;М;КУРГАН")
+        Dim path = IO.Path.Combine(Folder(), "VALIDATION-ANS-045-1234-07-001.xml")
+        Dim answer = Function(id As String, snils As String, status As String) "<Валидация_ответ><ИдентификаторЗапроса>" & id &
+            "</ИдентификаторЗапроса><СНИЛС>" & snils & "</СНИЛС><Фамилия>Ф</Фамилия><Имя>И</Имя><Отчество>О</Отчество><ДатаРождения>01.01.1980</ДатаРождения>" &
+            "<РезультатВалидации><Статус>" & status & "</Статус><Пояснение>нет</Пояснение></РезультатВалидации></Валидация_ответ>"
+        IO.File.WriteAllText(path, "<?xml version=""1.0"" encoding=""windows-1251""?><ФайлПФР>" & answer("1", "112-233-445 95", "СНИЛС ПОДТВЕРЖДЕН") &
+                             answer("999", "000-000-000 00", "СНИЛС НЕ НАЙДЕН") & "</ФайлПФР>", Text.Encoding.GetEncoding(1251))
+        Dim form As New Import_otvet_ans_Form()
+        form.Show()
+        form.OpenFileDialog1.FileName = path
+        AnsweringDialogs(Sub() form.Button1.PerformClick())
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is error_zag OrElse TypeOf x Is ANKETA_Form).ToArray()
+            f.Close()
+        Next
+
+        Assert.True(anketa.GetData(1)(0).verif)
+        Assert.Equal({"000-000-000 00|СНИЛС НЕ НАЙДЕН"}, datat.Rows.Cast(Of DataRow)().Select(Function(r) r("Снилс") & "|" & r("Статус")).ToArray())
+        Assert.StartsWith("000-000-000 00;", IO.File.ReadAllText(path & "_error_log.csv", Text.Encoding.GetEncoding(1251)))
+    End Sub
 
     <Fact>
     Public Sub PersonsDocumentIsSavedUnderThePersonAndDeleted()
