@@ -19,18 +19,6 @@ Public Class LocalRegisterTests
             measure("1", "<l:dateExpiration>2030-12-31Z</l:dateExpiration>") & measure("2", "") & "</p:elements></p:package></m:request>"
     End Function
 
-    ' Closes the dialogs the screens open (file dialogs, message boxes) while a test drives them.
-    Private Shared Function DialogCloser() As Timer
-        Dim timer As New Timer() With {.Interval = 300}
-        AddHandler timer.Tick, Sub()
-                                   For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                       f.Close()
-                                   Next
-                               End Sub
-        timer.Start()
-        Return timer
-    End Function
-
     <Theory>
     <InlineData("1.0.2")>
     <InlineData("1.0.3")>
@@ -59,7 +47,7 @@ Public Class LocalRegisterTests
         TestDb.Scalar("INSERT INTO LOC_CATEGORY (ID, code, title, codeCategoryKMSZ) VALUES ('a', '04504511234', 'Инвалиды', '1234')")
         Loc_Module.global_re = "045"
         Loc_Module.global_kod_postav = "0451"
-        Using closer = DialogCloser(), form As New LocKategForm()
+        Using closer = TestDb.DialogCloser(), form As New LocKategForm()
             form.Show()
             form.Button1.PerformClick()
             form.TitleTextBox.Text = "Ветераны"
@@ -87,7 +75,7 @@ Public Class LocalRegisterTests
 
         Dim dir = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
         Dim good = IO.Path.Combine(dir, "0451_10.05.I_001.XML")
-        Using closer = DialogCloser()
+        Using closer = TestDb.DialogCloser()
             Dim kontrol As New Kontrol_Kategory_Form()
             kontrol.Show()
             Global.EGISSO_assistant.My.MyProject.Forms.export_locMSZ_Form.vig(good)

@@ -26,4 +26,16 @@ Public Module TestDb
         End Using
     End Function
 
+    ' Closes the dialogs the screens open (file dialogs, message boxes) while a test drives them.
+    Public Function DialogCloser() As Timer
+        Dim timer As New Timer() With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
 End Module

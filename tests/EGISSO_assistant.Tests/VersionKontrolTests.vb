@@ -1,16 +1,10 @@
 Public Class VersionKontrolTests
 
-    ' The handlers end in a message box; a timer closes it so the handler returns.
+    ' The handlers end in a message box; it is closed so the handler returns.
     Private Shared Sub ClickAndCloseMessage(button As Button)
-        Dim closer As New Timer With {.Interval = 100}
-        AddHandler closer.Tick, Sub()
-                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToArray()
-                                        f.Close()
-                                    Next
-                                End Sub
-        closer.Start()
-        button.PerformClick()
-        closer.Stop()
+        Using TestDb.DialogCloser()
+            button.PerformClick()
+        End Using
     End Sub
 
     <Fact>
