@@ -390,7 +390,7 @@ Partial Class Doc_Form
         '
         'Pas_dateMaskedTextBox
         '
-        Me.Pas_dateMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "pas_date", True))
+        Me.Pas_dateMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "pas_date", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Pas_dateMaskedTextBox.Location = New System.Drawing.Point(80, 58)
         Me.Pas_dateMaskedTextBox.Mask = "00.00.0000"
         Me.Pas_dateMaskedTextBox.Name = "Pas_dateMaskedTextBox"
@@ -399,7 +399,7 @@ Partial Class Doc_Form
         '
         'Rogd_dateMaskedTextBox
         '
-        Me.Rogd_dateMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "rogd_date", True))
+        Me.Rogd_dateMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "rogd_date", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Rogd_dateMaskedTextBox.Location = New System.Drawing.Point(75, 58)
         Me.Rogd_dateMaskedTextBox.Mask = "00.00.0000"
         Me.Rogd_dateMaskedTextBox.Name = "Rogd_dateMaskedTextBox"
@@ -408,7 +408,7 @@ Partial Class Doc_Form
         '
         'In_dateMaskedTextBox
         '
-        Me.In_dateMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "in_date", True))
+        Me.In_dateMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocBindingSource, "in_date", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.In_dateMaskedTextBox.Location = New System.Drawing.Point(78, 34)
         Me.In_dateMaskedTextBox.Mask = "00.00.0000"
         Me.In_dateMaskedTextBox.Name = "In_dateMaskedTextBox"

@@ -11,6 +11,8 @@ Public Class Doc_Form
 
     Private Sub Doc_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.DocTableAdapter.Fill(Me.FaktNaznDataSet.doc, global_id_anketa)
+        ' The dialog is shown again for each person; Mono leaves the boxes showing the last one's values.
+        Me.DocBindingSource.ResetBindings(False)
 
         'создаем запись, если таковой нет в БД
         If DocBindingSource.Count = 0 Then

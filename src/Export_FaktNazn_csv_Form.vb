@@ -152,8 +152,8 @@ Public Class Export_FaktNazn_csv_Form
                     Case False
                         ii_dom = "0"
                 End Select
-                comment = FaktViewDataGridView.Item("comment", i).Value
-                nuzh = FaktViewDataGridView.Item("content", i).Value
+                If Not IsDBNull(FaktViewDataGridView.Item("comment", i).Value) Then comment = FaktViewDataGridView.Item("comment", i).Value Else comment = ""
+                If Not IsDBNull(FaktViewDataGridView.Item("content", i).Value) Then nuzh = FaktViewDataGridView.Item("content", i).Value Else nuzh = ""
                 ' Each row is appended separately in Windows-1251. If an error occurs, the file
                 ' keeps the header and the rows written before it.
                 System.IO.File.AppendAllText(file, dec_num & ";" & snils & ";" & fa & ";" & im & ";" & ot & ";" & pol & ";" & dr & ";" & dokument_pr & ";" & str_osn & ";" & decision_date & ";" & dateStart & ";" & dateFinish & ";" & i_use_sn & ";" & kriter & ";" & kod_form_pred & ";" & sum & ";" & soderz & ";" & ii_dom & ";" & nuzh & ";" & comment & "" & vbNewLine, System.Text.Encoding.GetEncoding(1251))

@@ -77,6 +77,7 @@ Public Class Import_otvet_ans_Form
 
 
             If err = 1 Then
+                error_zag.DataGridView1.DataSource = datat
                 error_zag.Show()
                 MsgBox("Загрузка завершена." & vbNewLine & "Лог файл с ошибками выложен.")
             Else

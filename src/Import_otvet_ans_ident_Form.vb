@@ -79,6 +79,7 @@ Public Class Import_otvet_ans_ident_Form
 
             ' err spans all files; one failure anywhere sets it.
             If err = 1 Then
+                error_zag.DataGridView1.DataSource = datat
                 error_zag.Show()
                 MsgBox("Загрузка завершена." & vbNewLine & "Лог файл с ошибками выложен.")
             Else

@@ -178,5 +178,6 @@ CREATE TABLE kl_msz_csv (
     type  INTEGER                         -- 1 / 0 distinguishes the two adapters
 );
 
--- One row for the password table: "UPDATE users SET pass = ..." has no WHERE. No password is made up for it.
-INSERT INTO users (pass) VALUES (NULL);
+-- One row for the password table: "UPDATE users SET pass = ..." has no WHERE. It holds the empty password as
+-- the program stores passwords (Encrypt("")), so the first change takes an empty old password.
+INSERT INTO users (pass) VALUES ('mB33645tfM++aiIqtS3cPg==');

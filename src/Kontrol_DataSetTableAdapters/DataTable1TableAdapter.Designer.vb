@@ -142,7 +142,8 @@ Namespace Kontrol_DataSetTableAdapters
                 "                         reason ON reason.id_fakt = Fakt_nazn.id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "                         recipient ON recipient.id_fakt = Fakt_nazn.id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "                         anketa ON anketa.n = reason.id_anketa"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
-                "WHERE        (anketa.n IS NULL) OR (anketa.SNILS IS NULL) OR (anketa.fa IS NULL) OR (anketa.im IS NULL) OR (anketa.ot IS NULL) OR (anketa.dr IS NULL) OR (anketa.pol IS NULL)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+                "WHERE        ((anketa.n IS NULL) OR (anketa.SNILS IS NULL) OR (anketa.fa IS NULL) OR (anketa.im IS NULL) OR (anketa.ot IS NULL) OR (anketa.dr IS NULL) OR (anketa.pol IS NULL)) AND"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+                "                         NOT (IFNULL(reason.snils, '') = '' AND reason.id_anketa IS NULL)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "ORDER BY id"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub

@@ -131,6 +131,31 @@ Public Class FactsTests
     End Sub
 
     <Fact>
+    Public Sub CsvExportWritesFactsWhoseContentAndCommentAreEmpty()
+        ChooseSupplier()
+        Dim ds As New FaktNaznDataSet()
+        For Each form In {"01", "02", "04"}
+            Dim empty = form = "01"
+            Dim fakt = ds.Fakt_nazn.AddFakt_naznRow("fakt-" & form, Nothing, "lmsz-1", "cat-1", #1/10/2024#, #2/1/2024#, Nothing, True, Nothing, form, 100, "01", Nothing,
+                                                    If(empty, Nothing, "содержание"), If(empty, Nothing, "комментарий"), "0101")
+            ds.recipient.AddrecipientRow(fakt, Nothing, 1)
+        Next
+        Dim manager As New FaktNaznDataSetTableAdapters.TableAdapterManager With {
+            .Fakt_naznTableAdapter = New FaktNaznDataSetTableAdapters.Fakt_naznTableAdapter(),
+            .recipientTableAdapter = New FaktNaznDataSetTableAdapters.recipientTableAdapter()}
+        manager.UpdateAll(ds)
+        Dim shown = Answer()
+        Dim path = IO.Path.GetTempFileName()
+        Using export As New Export_FaktNazn_csv_Form()
+            export.Show()
+            export.vig(path)
+        End Using
+        Application.DoEvents()
+        Assert.Equal({"fakt-01", "fakt-02", "fakt-04"}, IO.File.ReadAllLines(path, Text.Encoding.GetEncoding(1251)).Skip(1).Select(Function(l) l.Split(";"c)(0)).OrderBy(Function(x) x).ToArray())
+        Assert.DoesNotContain("ОШИБКА!", shown)
+    End Sub
+
+    <Fact>
     Public Sub ImportSkipsRowsWithoutSnilsAndLoadsTheRest()
         ChooseSupplier()
         Dim path = IO.Path.GetTempFileName() & ".csv"

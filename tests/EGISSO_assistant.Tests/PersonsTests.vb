@@ -129,6 +129,73 @@ Public Class PersonsTests
         Assert.Equal(0L, CLng(TestDb.Scalar("SELECT count(*) FROM doc")))
     End Sub
 
+    ' Документы is clicked for a person; the dialog's series is noted, a series and the passport date typed, then
+    ' Save. A dialog that does not close on Save is noted and closed with valid dates.
+    <Fact>
+    Public Sub DocumentsCloseOnSaveWithAndWithoutADateAndOpenForTheNextPerson()
+        Supplier("112-233-445 95;ИВАНОВ;ИВАН;ИВАНОВИЧ;05.03.1980;М;КУРГАН", "222-333-444 05;ПЕТРОВА;МАРИЯ;;12.07.1975;Ж;")
+        Dim form As New ANKETA_Form()
+        form.Show()
+        Dim seen As New List(Of String)
+        Dim documents = Sub(row As Integer, [date] As String)
+                            Dim ticks = 0
+                            Using timer As New Timer With {.Interval = 100}
+                                AddHandler timer.Tick, Sub()
+                                                           Dim doc = Application.OpenForms.OfType(Of Doc_Form)().FirstOrDefault(Function(f) f.Visible)
+                                                           If doc Is Nothing Then Return
+                                                           ticks += 1
+                                                           If ticks = 1 Then
+                                                               seen.Add(doc.Pas_seriaTextBox.Text)
+                                                               doc.Pas_seriaTextBox.Text = "370" & row
+                                                               doc.Pas_dateMaskedTextBox.Text = [date]
+                                                               doc.DocBindingNavigatorSaveItem.PerformClick()
+                                                           ElseIf ticks = 10 Then
+                                                               seen.Add("not closed")
+                                                               For Each box In {doc.Pas_dateMaskedTextBox, doc.Rogd_dateMaskedTextBox, doc.In_dateMaskedTextBox}
+                                                                   box.Text = "01.01.2000"
+                                                               Next
+                                                               doc.Close()
+                                                           End If
+                                                       End Sub
+                                timer.Start()
+                                form.AnketaDataGridView.CurrentCell = form.AnketaDataGridView(1, row)
+                                form.GetType().GetMethod("AnketaDataGridView_CellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form.AnketaDataGridView, New DataGridViewCellEventArgs(1, row)})
+                            End Using
+                        End Sub
+        documents(0, "")
+        documents(1, "01.02.2003")
+        documents(0, "")
+        form.Close()
+        Assert.Equal({"", "", "3700"}, seen)
+        Assert.Equal("1|3700|;2|3701|2003-02-01", TestDb.Scalar("SELECT group_concat(id_anketa || '|' || pas_seria || '|' || ifnull(substr(pas_date, 1, 10), ''), ';') FROM doc"))
+    End Sub
+
+    <Fact>
+    Public Sub FailedAnswersListTheImportJustRunWhenAlreadyOpen()
+        Supplier("112-233-445 95;ИВАНОВ;ИВАН;ИВАНОВИЧ;05.03.1980;М;КУРГАН")
+        Dim dir = Folder()
+        IO.File.WriteAllText(IO.Path.Combine(dir, "v.xml"), "<?xml version=""1.0"" encoding=""windows-1251""?><ФайлПФР><Валидация_ответ><ИдентификаторЗапроса>1</ИдентификаторЗапроса>" &
+                             "<СНИЛС>112-233-445 95</СНИЛС><Фамилия>ИВАНОВ</Фамилия><Имя>И</Имя><Отчество>О</Отчество><ДатаРождения>05.03.1980</ДатаРождения>" &
+                             "<РезультатВалидации><Статус>СНИЛС НЕ НАЙДЕН</Статус><Пояснение>нет</Пояснение></РезультатВалидации></Валидация_ответ></ФайлПФР>", Text.Encoding.GetEncoding(1251))
+        IO.File.WriteAllText(IO.Path.Combine(dir, "i.xml"), "<?xml version=""1.0"" encoding=""windows-1251""?><ФайлПФР><Идентификация_ответ><ИдентификаторЗапроса>1</ИдентификаторЗапроса>" &
+                             "<Фамилия>ПЕТРОВ</Фамилия><Имя>П</Имя><Отчество>П</Отчество><ДатаРождения>01.01.1990</ДатаРождения><МестоРождения><ГородРождения>К</ГородРождения>" &
+                             "<РайонРождения/><ОбластьРождения/></МестоРождения><РезультатИдентификации><Статус>НЕ ИДЕНТИФИЦИРОВАН</Статус></РезультатИдентификации></Идентификация_ответ></ФайлПФР>", Text.Encoding.GetEncoding(1251))
+        Dim validation As New Import_otvet_ans_Form()
+        validation.Show()
+        validation.OpenFileDialog1.FileName = IO.Path.Combine(dir, "v.xml")
+        AnsweringDialogs(Sub() validation.Button1.PerformClick())
+        Dim identification As New Import_otvet_ans_ident_Form()
+        identification.Show()
+        identification.OpenFileDialog1.FileName = IO.Path.Combine(dir, "i.xml")
+        AnsweringDialogs(Sub() identification.Button1.PerformClick())
+        Dim failed = Application.OpenForms.OfType(Of error_zag)().Single()
+        Dim listed = failed.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Фамилия").Value)).ToArray()
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is error_zag OrElse TypeOf x Is ANKETA_Form).ToArray()
+            f.Close()
+        Next
+        Assert.Equal({"ПЕТРОВ"}, listed)
+    End Sub
+
     <Fact>
     Public Sub PersonsFlagShowsTickedAndUntickingItSavesZero()
         Supplier("112-233-445 95;ИВАНОВ;ИВАН;ИВАНОВИЧ;05.03.1980;М;КУРГАН")

@@ -74,24 +74,25 @@ Public Class SuppliersClassifiersTests
     End Sub
 
     <Fact>
-    Public Sub PasswordChangesOnlyFromTheStoredOne()
+    Public Sub FirstPasswordChangeTakesAnEmptyOldOneAndTheNextOnlyTheStoredOne()
         TestDb.Fresh()
         Dim users As New DataSetTableAdapters.usersTableAdapter()
-        users.UpdateQuery(Encrypt("старый"))
-        Dim form As New new_pass()
-        form.Show()
-        form.TextBox1.Text = "неверный"
-        form.TextBox2.Text = "новый"
-        form.TextBox3.Text = "новый"
-        form.Button1.PerformClick()
-        Assert.Equal("Пароль неверный.", form.Label4.Text)
-        Assert.Equal(Encrypt("старый"), users.Pass())
-        form.Close()
-
-        ' The right old password leads to a message box; these are the calls the form makes then.
-        Assert.Equal(Encrypt("старый"), users.Pass())
-        users.UpdateQuery(Encrypt("новый"))
-        Assert.Equal(Encrypt("новый"), users.Pass())
+        Dim change = Function(old As String, [new] As String)
+                         Dim form As New new_pass()
+                         form.Show()
+                         form.TextBox1.Text = old
+                         form.TextBox2.Text = [new]
+                         form.TextBox3.Text = [new]
+                         Using TestDb.DialogCloser()
+                             form.Button1.PerformClick()
+                         End Using
+                         form.Close()
+                         Return form.Label4.Text
+                     End Function
+        Assert.Equal("", change("", "первый"))
+        Assert.Equal(Encrypt("первый"), users.Pass())
+        Assert.Equal("Пароль неверный.", change("неверный", "второй"))
+        Assert.Equal(Encrypt("первый"), users.Pass())
     End Sub
 
 End Class
