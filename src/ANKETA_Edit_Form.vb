@@ -7,7 +7,9 @@ Public Class ANKETA_Edit_Form
             Me.AnketaBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataSet)
         Catch ex As Exception
-
+            If MessageBox.Show("Не удалось сохранить изменения: " & ex.Message & vbCrLf & "Закрыть без сохранения?", "Ошибка сохранения", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.No Then
+                e.Cancel = True
+            End If
         End Try
 
     End Sub
@@ -32,7 +34,7 @@ Public Class ANKETA_Edit_Form
             DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show("Не удалось сохранить изменения: " & ex.Message, "Ошибка сохранения", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -45,6 +47,7 @@ Public Class ANKETA_Edit_Form
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        If Me.AnketaDataGridView.CurrentRow Is Nothing Then Exit Sub
         If MessageBox.Show("Вы действительно хотите удалить данную запись?", "Удаление застрахованного лица", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
             ' The "id" column is bound to n. The row is deleted in the database at once, not on
             ' Save.
@@ -72,7 +75,7 @@ Public Class ANKETA_Edit_Form
             DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show("Не удалось сохранить изменения: " & ex.Message, "Ошибка сохранения", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
