@@ -3,11 +3,14 @@ Public Class ANKETA_Select_Form
     Private Sub ANKETA_Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Validate commits the cell being edited before EndEdit pushes the row; save errors on
-            ' closing are ignored.
+            ' closing are reported and the user may keep the form open.
             Me.Validate()
             Me.AnketaBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataSet)
         Catch ex As Exception
+            If MessageBox.Show("Не удалось сохранить изменения: " & ex.Message & vbCrLf & "Закрыть без сохранения?", "ОШИБКА!", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.No Then
+                e.Cancel = True
+            End If
         End Try
     End Sub
 
@@ -20,6 +23,7 @@ Public Class ANKETA_Select_Form
             Try
                 Me.AnketaTableAdapter1.Fill(Me.DataSet.anketa, Egisso_Modul.id_postav)
             Catch ex As Exception
+                MessageBox.Show("Не удалось загрузить данные: " & ex.Message, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -30,6 +34,7 @@ Public Class ANKETA_Select_Form
             Me.AnketaBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataSet)
         Catch ex As Exception
+            MessageBox.Show("Не удалось сохранить изменения: " & ex.Message, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -39,6 +44,7 @@ Public Class ANKETA_Select_Form
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        If AnketaDataGridView.CurrentRow Is Nothing Then Exit Sub
         If MessageBox.Show("Вы действительно хотите удалить данную запись?", "Удаление застрахованного лица", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
             ' Deletes in the database directly, then refills; ClearBeforeFill drops any unsaved
             ' grid edits.
@@ -66,9 +72,9 @@ Public Class ANKETA_Select_Form
             MessageBox.Show("Ошибка! Выбрано застрахованное лицо без СНИЛС.", "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             fakt_snils = ""
         End Try
-        fakt_fam = CStr(AnketaDataGridView("fa", AnketaDataGridView.CurrentCell.RowIndex).Value)
-        fakt_im = CStr(AnketaDataGridView("im", AnketaDataGridView.CurrentCell.RowIndex).Value)
-        fakt_ot = CStr(AnketaDataGridView("ot", AnketaDataGridView.CurrentCell.RowIndex).Value)
+        fakt_fam = Convert.ToString(AnketaDataGridView("fa", AnketaDataGridView.CurrentCell.RowIndex).Value)
+        fakt_im = Convert.ToString(AnketaDataGridView("im", AnketaDataGridView.CurrentCell.RowIndex).Value)
+        fakt_ot = Convert.ToString(AnketaDataGridView("ot", AnketaDataGridView.CurrentCell.RowIndex).Value)
         fakt_dr = CStr(AnketaDataGridView("dr", AnketaDataGridView.CurrentCell.RowIndex).Value)
 
         Me.Close()
