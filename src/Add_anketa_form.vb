@@ -36,7 +36,7 @@ Public Class Add_anketa_form
                 Me.Dispose()
                 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "ВНИМАНИЕ", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
        
@@ -63,10 +63,10 @@ Public Class Add_anketa_form
     End Sub
 
     Private Sub FaTextBox_TextChanged(sender As Object, e As System.EventArgs) Handles FaTextBox.TextChanged
-        ' Only the last character is tested, using Like with the pattern "*c*". Empty text gives
-        ' "**", which matches, so nothing is cut. Cutting a character sets Text and raises this
+        ' Only the last character is tested, by looking it up in the allowed set. Empty text gives
+        ' an empty string, which is found, so nothing is cut. Cutting a character sets Text and raises this
         ' event again, so several bad trailing characters are removed one at a time.
-        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -" Like ("*" & UCase(Strings.Right(FaTextBox.Text, 1)) & "*") Then
+        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -".Contains(UCase(Strings.Right(FaTextBox.Text, 1))) Then
             'do nothing
         Else : Try
                 FaTextBox.Text = Strings.Left(FaTextBox.Text, (Len(FaTextBox.Text) - 1))
@@ -86,7 +86,7 @@ Public Class Add_anketa_form
     ''' Same rule as the surname field.
     ''' </summary>
     Private Sub ImTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles ImTextBox.TextChanged
-        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -" Like ("*" & UCase(Strings.Right(ImTextBox.Text, 1)) & "*") Then
+        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -".Contains(UCase(Strings.Right(ImTextBox.Text, 1))) Then
             'do nothing
         Else : Try
                 ImTextBox.Text = Strings.Left(ImTextBox.Text, (Len(ImTextBox.Text) - 1))
@@ -97,7 +97,7 @@ Public Class Add_anketa_form
     End Sub
 
     Private Sub OtTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles OtTextBox.TextChanged
-        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -" Like ("*" & UCase(Strings.Right(OtTextBox.Text, 1)) & "*") Then
+        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -".Contains(UCase(Strings.Right(OtTextBox.Text, 1))) Then
             'do nothing
         Else : Try
                 OtTextBox.Text = Strings.Left(OtTextBox.Text, (Len(OtTextBox.Text) - 1))
@@ -111,7 +111,7 @@ Public Class Add_anketa_form
     ''' Place fields use the same rule as the name fields.
     ''' </summary>
     Private Sub GorodTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles GorodTextBox.TextChanged
-        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -" Like ("*" & UCase(Strings.Right(GorodTextBox.Text, 1)) & "*") Then
+        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -".Contains(UCase(Strings.Right(GorodTextBox.Text, 1))) Then
             'do nothing
         Else : Try
                 GorodTextBox.Text = Strings.Left(GorodTextBox.Text, (Len(GorodTextBox.Text) - 1))
@@ -122,7 +122,7 @@ Public Class Add_anketa_form
     End Sub
 
     Private Sub RaionTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles RaionTextBox.TextChanged
-        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -" Like ("*" & UCase(Strings.Right(RaionTextBox.Text, 1)) & "*") Then
+        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -".Contains(UCase(Strings.Right(RaionTextBox.Text, 1))) Then
             'do nothing
         Else : Try
                 RaionTextBox.Text = Strings.Left(RaionTextBox.Text, (Len(RaionTextBox.Text) - 1))
@@ -133,7 +133,7 @@ Public Class Add_anketa_form
     End Sub
 
     Private Sub OblastTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles OblastTextBox.TextChanged
-        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -" Like ("*" & UCase(Strings.Right(OblastTextBox.Text, 1)) & "*") Then
+        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -".Contains(UCase(Strings.Right(OblastTextBox.Text, 1))) Then
             'do nothing
         Else : Try
                 OblastTextBox.Text = Strings.Left(OblastTextBox.Text, (Len(OblastTextBox.Text) - 1))
@@ -144,7 +144,7 @@ Public Class Add_anketa_form
     End Sub
 
     Private Sub StranaTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles StranaTextBox.TextChanged
-        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -" Like ("*" & UCase(Strings.Right(StranaTextBox.Text, 1)) & "*") Then
+        If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -".Contains(UCase(Strings.Right(StranaTextBox.Text, 1))) Then
             'do nothing
         Else : Try
                 StranaTextBox.Text = Strings.Left(StranaTextBox.Text, (Len(StranaTextBox.Text) - 1))
