@@ -40,6 +40,7 @@ Public Class Add_fakt_Form
 
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim saved As Boolean = False
         Try
             ' Set again before EndEdit because id_fakt is bound to the recipient row. EndEdit is
             ' what pushes both text boxes into their rows.
@@ -50,14 +51,20 @@ Public Class Add_fakt_Form
             Me.Fakt_naznBindingSource.EndEdit()
             Me.RecipientBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.FaktNaznDataSet)
+            saved = True
 
-            ' Runs only if UpdateAll succeeded. Any exception skips it and leaves DialogResult
+            ' Runs only if UpdateAll succeeded. An exception before the save leaves DialogResult
             ' unset, so the dialog stays open.
             Me.ReasonViewTableAdapter.DeleteReason_not_fakt()
             DialogResult = Windows.Forms.DialogResult.Yes
 
         Catch ex As Exception
-            MessageBox.Show("Ошибка сохранения! Не заполнены обязательные поля.", "ОШИБКА!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
+            If saved Then
+                MessageBox.Show(ex.Message, "ОШИБКА!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
+                DialogResult = Windows.Forms.DialogResult.Yes
+            Else
+                MessageBox.Show("Ошибка сохранения! " & ex.Message, "ОШИБКА!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
+            End If
         End Try
     End Sub
 
