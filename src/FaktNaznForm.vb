@@ -69,10 +69,11 @@ Public Class FaktNaznForm
             Me.RecipientBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.FaktNaznDataSet)
         Catch ex As Exception
-            ' Every failure, including database errors, is reported as missing required fields.
-            MessageBox.Show("Ошибка сохранения! Не заполнены обязательные поля.", "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ' The failure's own message is reported to the user.
+            MessageBox.Show("Ошибка сохранения! " & ex.Message, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
         End Try
-        ' The refill runs whether or not the save succeeded. With ClearBeforeFill set, rows left
+        ' The refill runs only after a successful save. With ClearBeforeFill set, rows left
         ' unsaved are dropped from the table. recipient is refilled too, so a saved recipient
         ' carries its database id and can be deleted in the same session.
         Me.Fakt_naznTableAdapter.Fill(Me.FaktNaznDataSet.Fakt_nazn, global_kod_postav)
@@ -128,7 +129,8 @@ Public Class FaktNaznForm
 
             Me.Id_faktTextBox.Text = newguid
         Catch ex As Exception
-
+            MessageBox.Show("Ошибка добавления записи! " & ex.Message, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
         End Try
 
         Try
