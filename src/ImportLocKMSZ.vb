@@ -24,7 +24,7 @@ Public Class ImportLocKMSZ
                     id_gen = False
                     xml_im(OpenFileDialog1.FileName, id_gen)
                 End If
-                ' An exception raised while loading the file is caught below with no message, and
+                ' An exception raised while loading the file is caught below and shown, and
                 ' the form stays open.
                 If err = 0 Then
                     MessageBox.Show("Импорт данных успешно завершен." & IIf(id_gen = True, " При импорте сгенерированы новые идентификаторы для мер и категорий.", ""), "УСПЕШНО", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -34,7 +34,7 @@ Public Class ImportLocKMSZ
                     Me.Close()
                 End If
             Catch ex As Exception
-
+                MessageBox.Show("Ошибка импорта файла: " & ex.Message, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -70,7 +70,10 @@ Public Class ImportLocKMSZ
         Dim arr_id2(1000) As String
 
         ' Only this exact path and these namespaces are read; a file with another root or
-        ' namespace imports nothing, leaves err at 0 and is reported as a success.
+        ' namespace is rejected with an exception before anything is imported.
+        If xdoc.Root Is Nothing OrElse xdoc.Root.Name <> nsmsg + "request" Then
+            Throw New XmlException("Файл не является пакетом локальных МСЗ ожидаемого формата.")
+        End If
         For Each elem In xdoc.Elements(nsmsg + "request").Elements(nspackage + "package").Elements(nspackage + "elements").Elements(nspackage + "localMSZ")
             Try
 
@@ -112,8 +115,11 @@ Public Class ImportLocKMSZ
                     If id_gen = True Then
                         ' Category IDs are mapped across the whole file, not per measure, so a
                         ' category shared by several measures gets one generated GUID and
-                        ' consistent link rows. Slots 1 to 1000 are used; more categories than
-                        ' that throws, which the outer Catch reports and counts for this measure.
+                        ' consistent link rows. The slot arrays grow when more slots are needed.
+                        If linegr > arr_id.GetUpperBound(0) Then
+                            ReDim Preserve arr_id(linegr * 2)
+                            ReDim Preserve arr_id2(linegr * 2)
+                        End If
                         If linegr > 1 Then
                             'проверяем на наличие одинаковых идентификаторов 
                             For i As Integer = 1 To linegr
@@ -217,9 +223,10 @@ met:
 
                 Try
                     ' The measure row is written after its child rows. CDate parses with the
-                    ' current culture, and any failure here is swallowed, not counted in err.
+                    ' current culture, and any failure here is passed to the outer Catch and counted in err.
                     LOC_KL_MSZTableAdapter.Insert(idloc, codeloc, titleloc, CDate(dateb), datee, periodK, codeimMSZ1, codemsz, prform, npa, KBK, "Импортировано", Nothing, id_postav, estim)
                 Catch ex As Exception
+                    Throw
 
                 End Try
             Catch ex As Exception
