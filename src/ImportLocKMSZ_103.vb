@@ -10,8 +10,8 @@ Public Class ImportLocKMSZ_103
 
     Private Sub OpenFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         If IO.File.Exists(OpenFileDialog1.FileName) Then
-            ' Exceptions not handled inside xml_im, such as a failed XML load, are dropped here
-            ' silently, and the form stays open.
+            ' Exceptions not handled inside xml_im, such as a failed XML load, are reported here,
+            ' and the form stays open.
             Try
                 Dim id_gen As Boolean = False
                 If CheckBox1.Checked = True Then
@@ -36,7 +36,7 @@ Public Class ImportLocKMSZ_103
                     Me.Close()
                 End If
             Catch ex As Exception
-
+                MessageBox.Show("Ошибка загрузки файла локальной МСЗ: " & ex.Message, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -61,6 +61,10 @@ Public Class ImportLocKMSZ_103
         Dim id_new_1(1000) As String
         Dim i_categ As Integer = 0
 
+        ' A file with another root or namespace version is rejected before anything is imported.
+        If Ofx.Root Is Nothing OrElse Ofx.Root.Name <> msgNS + "request" Then
+            Throw New XmlException("Файл не является пакетом локальных МСЗ ожидаемого формата.")
+        End If
         'перебор всех элементов localMSZ
         For Each rootElement In Ofx.Elements(msgNS + "request").Elements(typeNS + "package").Elements(typeNS + "elements").Elements(typeNS + "localMSZ")
             Try
@@ -115,6 +119,10 @@ Public Class ImportLocKMSZ_103
                     Dim id_category As String = ""
 
                     i_categ = i_categ + 1
+                    If i_categ > UBound(id_categ) Then
+                        ReDim Preserve id_categ(UBound(id_categ) * 2)
+                        ReDim Preserve id_new_1(UBound(id_new_1) * 2)
+                    End If
                     'замена номеров всех спр по новому алгоритму
                     If id_gen = True Then
                         If i_categ > 1 Then
@@ -227,12 +235,12 @@ next_two:
                 'ЗАПОЛНЕНИЕ ГЛАВНОЙ ТАБЛИЦЫ
                 Try
                     ' The main row is written last, after its child rows. A failure here,
-                    ' including an unparsable dateEnact, is swallowed and leaves the child rows in
-                    ' place without increasing err. id_proc is never assigned, so it is always
+                    ' including an unparsable dateEnact, goes to the outer handler, which counts it
+                    ' in err; the child rows stay in place. id_proc is never assigned, so it is always
                     ' passed as Nothing.
                     Me.LOC_KL_MSZTableAdapter.Insert(id_new, ID, ID_VID, CDate(ID_POSTUP), dateEnd, ID_SECT, codePartKMSZ, codeMSZ, codeProvisionForm, codeLevelNPA, KBKCode, "Импортировано", id_proc, id_postav, ID_SPR)
                 Catch ex As Exception
-
+                    Throw
                 End Try
 
             Catch ex As Exception
