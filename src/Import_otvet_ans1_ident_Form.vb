@@ -9,7 +9,7 @@ Public Class Import_otvet_ans1_ident_Form
         Try
             AnketaTableAdapter.Insert()
         Catch ex As Exception
-
+            err = err + 1
         End Try
     End Sub
     Private Function sql_str(ByVal value As String) As String
@@ -62,7 +62,7 @@ Public Class Import_otvet_ans1_ident_Form
                     id_zapros = xelem.Element("ИдентификаторЗапроса").Value
                     fam = sql_str(xelem.Element("Фамилия").Value)
                     im = sql_str(xelem.Element("Имя").Value)
-                    ot = sql_str(xelem.Element("Отчество").Value)
+                    ot = sql_str(If(xelem.Element("Отчество")?.Value, ""))
                     dr = sql_str(xelem.Element("ДатаРождения").Value)
                     pol = sql_str(xelem.Element("Пол").Value)
                     rezult = xelem.Element("РезультатИдентификации").Element("Статус").Value
