@@ -40,13 +40,13 @@ Public Class Import_otvet_ans_Form
                     znach2 += 1
                     ProgressBar1.Value = znach2
                     Application.DoEvents()
-                    ' Each element read here must exist; Element returns Nothing for a missing one
-                    ' and .Value then throws.
+                    ' Each element read here, except Отчество, must exist; Element returns Nothing for
+                    ' a missing one and .Value then throws.
                     xCount1 = xe2.Element("ИдентификаторЗапроса").Value
                     oshibka = xe2.Element("СНИЛС").Value
                     familia = xe2.Element("Фамилия").Value
                     imya = xe2.Element("Имя").Value
-                    otch = xe2.Element("Отчество").Value
+                    otch = If(CStr(xe2.Element("Отчество")), "")
                     data_rog = xe2.Element("ДатаРождения").Value
                     statut = xe2.Element("РезультатВалидации").Element("Статус").Value
                     ' Exact, case-sensitive match; any other status counts as a failure and goes
@@ -54,6 +54,9 @@ Public Class Import_otvet_ans_Form
                     If statut = "СНИЛС ПОДТВЕРЖДЕН" Then
                         Try
                             AnketaTableAdapter.UpdateValidacia(xCount1)
+                        Catch ex As Common.DbException
+                            MessageBox.Show("Ошибка базы данных при обработке записи " & xCount1 & " файла " & sPath & ":" & vbNewLine & ex.Message & vbNewLine & "Загрузка прервана, предыдущие записи уже обновлены.", "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                            Exit Sub
                         Catch ex As Exception
                             MessageBox.Show("Ошибка в формате ответа. Идентификаторы в ответе не соответствуют идентификаторам в запросе.", "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Stop)
                             Exit Sub
