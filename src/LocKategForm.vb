@@ -45,10 +45,11 @@ Public Class LocKategForm
                 Me.TableAdapterManager.UpdateAll(Me.LocMSZ_DataSet)
             Catch ex As Exception
                 MessageBox.Show("Ошибка! Не заполнены обязательные поля", "Ошибка сохранения данных", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return
             End Try
 
-            ' This reload runs even when the save failed; ClearBeforeFill empties the table first,
-            ' so unsaved rows and edits are dropped.
+            ' This reload runs only after a successful save; ClearBeforeFill empties the table first,
+            ' so unsaved rows and edits would be dropped.
             Me.LOC_CATEGORYTableAdapter.Fill(Me.LocMSZ_DataSet.LOC_CATEGORY)
         End If
 
@@ -63,7 +64,11 @@ Public Class LocKategForm
             Me.LOC_CATEGORYTableAdapter.Fill(Me.LocMSZ_DataSet.LOC_CATEGORY)
 
         Catch ex As Exception
-
+            ' Only the removed row comes back; other unsaved edits stay.
+            For Each row As DataRow In Me.LocMSZ_DataSet.LOC_CATEGORY.Select("", "", DataViewRowState.Deleted)
+                row.RejectChanges()
+            Next
+            MessageBox.Show("Ошибка! Не удалось удалить запись" & vbCrLf & ex.Message, "Ошибка удаления данных", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
     End Sub
