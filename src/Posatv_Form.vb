@@ -1,14 +1,19 @@
 Public Class Posatv_Form
     'поставщик
+    Private kod_postav_from_button As Boolean
 
     Private Sub Posatv_Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             Me.Validate()
             Me.PostavBindingSource.EndEdit()
-            ' The manager holds only PostavTableAdapter, so only Postav is saved. Failures are
-            ' ignored and the form still closes.
+            ' The manager holds only PostavTableAdapter, so only Postav is saved. On failure the
+            ' user is asked whether to close without saving.
             Me.TableAdapterManager.UpdateAll(Me.DataSet)
         Catch ex As Exception
+            If MessageBox.Show(ex.Message & vbCrLf & "Закрыть без сохранения?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.No Then
+                e.Cancel = True
+                Exit Sub
+            End If
         End Try
 
         Try
@@ -17,7 +22,7 @@ Public Class Posatv_Form
             ' Grid columns are read by index: 0 id, 1 name, 2 region, 3 supplier code, 4 export
             ' number. Reordering the columns changes what these globals get.
             id_postav = PostavDataGridView.Item(0, PostavDataGridView.CurrentRow.Index).Value
-            kod_postav = PostavDataGridView.Item(3, PostavDataGridView.CurrentRow.Index).Value
+            If Not kod_postav_from_button Then kod_postav = PostavDataGridView.Item(3, PostavDataGridView.CurrentRow.Index).Value
             kod_region = PostavDataGridView.Item(2, PostavDataGridView.CurrentRow.Index).Value
             name_posatv = PostavDataGridView.Item(1, PostavDataGridView.CurrentRow.Index).Value
             number_export = (Format(Val(PostavDataGridView.Item(4, PostavDataGridView.CurrentRow.Index).Value), "00"))
@@ -59,8 +64,10 @@ Public Class Posatv_Form
             global_number_export = Format(Val(PostavDataGridView.Item(4, PostavDataGridView.CurrentRow.Index).Value), "000")
             number_export = (Format(Val(PostavDataGridView.Item(4, PostavDataGridView.CurrentRow.Index).Value), "00"))
             ' Closing raises FormClosing, which saves again and reassigns these globals from the
-            ' current row.
+            ' current row, all but the short kod_postav.
+            kod_postav_from_button = True
             Me.Close()
+            kod_postav_from_button = False
         Catch ex As Exception
 
         End Try
@@ -77,14 +84,17 @@ Public Class Posatv_Form
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
+            Me.Validate()
+            Me.PostavBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.DataSet)
             ' Under a culture with a comma decimal separator, the mask's "." shows as ",". It is
             ' turned back to "." before storing.
             Me.PostavTableAdapter.Insert(MaskedTextBox1.Text, Replace(MaskedTextBox2.Text, ",", "."), Number_exportTextBox.Text, Name_postavTextBox.Text)
-            ' Insert writes straight to the database. This refill also drops unsaved grid edits.
+            ' Insert writes straight to the database. Pending grid edits are saved before it.
             Me.PostavTableAdapter.Fill(Me.DataSet.Postav)
             SplitContainer1.SplitterDistance = 25
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -95,7 +105,7 @@ Public Class Posatv_Form
             Me.TableAdapterManager.UpdateAll(Me.DataSet)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
