@@ -26,7 +26,7 @@ Public Class Select_local_cat_FAKTForm
 
         LocKategForm.ShowDialog()
         ' Reload so categories added in the catalogue appear.
-        LOC_CATEGORYTableAdapter.Fill(LocMSZ_DataSet.LOC_CATEGORY)
+        LOC_CATEGORYTableAdapter.FillBy1(LocMSZ_DataSet.LOC_CATEGORY, global_id_LMSZ)
 
     End Sub
 
