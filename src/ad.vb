@@ -117,6 +117,9 @@ Module ad
 
         Dim o As Object
         For Each o In ds.Value
+            If user.Properties(att).Value Is Nothing Then
+                Return False
+            End If
             Return user.Properties(att).Value.ToString
         Next
 
