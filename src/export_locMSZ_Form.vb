@@ -8,6 +8,7 @@ Public Class export_locMSZ_Form
     ''' into the given file. Any failure is shown in a message box rather than thrown.
     ''' </summary>
     Public Sub vig(ByVal file As String)
+        Dim xmlW As XmlTextWriter = Nothing
         Try
             Dim ns As XNamespace = "urn://egisso-ru/types/package-LMSZ/1.0.3"
             Dim ns2 As XNamespace = "urn://egisso-ru/types/local-MSZ/1.0.3"
@@ -21,7 +22,7 @@ Public Class export_locMSZ_Form
             Dim q3 As Integer
             Dim q4 As Integer
 
-            Dim xmlW As New XmlTextWriter(file, System.Text.Encoding.UTF8)
+            xmlW = New XmlTextWriter(file, System.Text.Encoding.UTF8)
 
             xmlW.WriteStartDocument()
 
@@ -197,7 +198,7 @@ Public Class export_locMSZ_Form
                 xmlW.WriteElementString("etlmsz", "KBKCode", Nothing, LOC_KL_MSZDataGridView.Item(10, q).Value)
                 xmlW.WriteString(vbNewLine)
                 ' Stamped with the export time, not with any date from the measure row.
-                xmlW.WriteElementString("etplmsz", "lastChanging", Nothing, Format(Now, "yyyy-MM-ddTHH:mm:ssZ"))
+                xmlW.WriteElementString("etplmsz", "lastChanging", Nothing, Format(Now.ToUniversalTime(), "yyyy-MM-ddTHH:mm:ssZ"))
                 xmlW.WriteString(vbNewLine)
 
                 xmlW.WriteEndElement()
@@ -213,6 +214,7 @@ Public Class export_locMSZ_Form
             MsgBox("Выгрузка успешно произведена.")
 
         Catch ex As Exception
+            If xmlW IsNot Nothing Then xmlW.Close()
             MessageBox.Show("Ошибка при выгрузке локальной меры " + err_id + ": " + ex.ToString, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
