@@ -8,6 +8,7 @@ Public Class kl_ed_izm_Form
     Private Sub Kl_ed_izmDataGridView_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kl_ed_izmDataGridView.CellContentClick
         ' Clicking content in any cell, not only the link, returns the current row's code and
         ' closes.
+        If e.RowIndex < 0 Then Exit Sub
         select_ed_izm = CStr(Kl_ed_izmDataGridView.Item("Kod", Kl_ed_izmDataGridView.CurrentRow.Index).Value)
         Me.Close()
     End Sub
