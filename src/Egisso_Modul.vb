@@ -63,4 +63,11 @@ Module Egisso_Modul
             grid.Rows.Add(cells)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Brackets the wildcards and brackets of a search text, so a filter's LIKE matches them literally.
+    ''' </summary>
+    Public Function EscapeLike(ByVal value As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(value, "[*%\[\]]", "[$0]")
+    End Function
 End Module

@@ -80,9 +80,10 @@ Public Class kl_msz_form
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        ' Quotes are doubled so the search text cannot end the filter's string literal; the
+        ' Quotes are doubled so the search text cannot end the filter's string literal, and
+        ' wildcard and bracket characters are bracketed so they match literally; the
         ' asterisks match the text anywhere in the code or the name.
-        Me.Kl_mer_soc_zachBindingSource.Filter = "kod like '*" & Replace(Trim(Me.TextBox1.Text), "'", "''") & "*' or name like '*" & Replace(Trim(Me.TextBox1.Text), "'", "''") & "*'"
+        Me.Kl_mer_soc_zachBindingSource.Filter = "kod like '*" & EscapeLike(Replace(Trim(Me.TextBox1.Text), "'", "''")) & "*' or name like '*" & EscapeLike(Replace(Trim(Me.TextBox1.Text), "'", "''")) & "*'"
 
     End Sub
 
