@@ -52,7 +52,7 @@ Public Class kl_poluch_msz_form
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         ' Doubling single quotes stops a quote typed in the search text from ending the filter
         ' literal. The '*' on both sides matches a code or name containing the text anywhere.
-        Dim searchText As String = Replace(Trim(Me.TextBox1.Text), "'", "''")
+        Dim searchText As String = EscapeLike(Replace(Trim(Me.TextBox1.Text), "'", "''"))
         Me.Kl_mszBindingSource.Filter = "kod like '*" & searchText & "*' or name like '*" & searchText & "*'"
     End Sub
 
