@@ -14,12 +14,14 @@ Public Class select_kateg_Form
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' Single quotes are doubled so a typed apostrophe cannot break the filter expression; the
         ' text is matched against both kod and name.
-        Kl_mszBindingSource.Filter = "kod like '*" + Replace(Trim(TextBox1.Text), "'", "''") + "*' or name like '*" + Replace(Trim(TextBox1.Text), "'", "''") + "*'"
+        Dim s As String = EscapeLike(Replace(Trim(TextBox1.Text), "'", "''"))
+        Kl_mszBindingSource.Filter = "kod like '*" + s + "*' or name like '*" + s + "*'"
     End Sub
 
     Private Sub Kl_mszDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kl_mszDataGridView.CellContentClick
         ' Column 1 is kod, after the link column; spaces are stripped from the returned code.
-        select_kateg = Replace(CStr(Kl_mszDataGridView.Item(1, Kl_mszDataGridView.CurrentCell.RowIndex).Value), " ", "")
+        If e.RowIndex < 0 Then Exit Sub
+        select_kateg = Replace(CStr(Kl_mszDataGridView.Item(1, e.RowIndex).Value), " ", "")
         Me.Close()
     End Sub
 
