@@ -442,7 +442,7 @@ Public Class ANKETA_Form
         ' The search text is upper-cased, and single quotes are doubled so it stays inside the
         ' filter's string literal. It matches "fa im ot" joined by single spaces, or any part of
         ' SNILS.
-        AnketaBindingSource.Filter = "(fa  + ' ' +  im + ' ' + ot ) like '*" + Replace(UCase(TextBox1.Text), "'", "''") + "*' or snils like '*" + Replace(UCase(TextBox1.Text), "'", "''") + "*'"
+        AnketaBindingSource.Filter = "(fa  + ' ' +  im + ' ' + ot ) like '*" + EscapeLike(Replace(UCase(TextBox1.Text), "'", "''")) + "*' or snils like '*" + EscapeLike(Replace(UCase(TextBox1.Text), "'", "''")) + "*'"
     End Sub
 
     Private Sub УДАЛИТЬВСЕХToolStripMenuItem_Click(sender As Object, e As EventArgs)

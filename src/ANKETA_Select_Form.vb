@@ -57,7 +57,7 @@ Public Class ANKETA_Select_Form
         ' Matches SNILS by prefix, or the joined surname, name and patronymic anywhere. Single
         ' quotes are doubled, so input like "о'нил" becomes "О''НИЛ" inside the quoted filter
         ' literal.
-        Me.AnketaBindingSource.Filter = "(snils) like '" + Replace(UCase(TextBox1.Text), "'", "''") + "*' or (fa  + ' ' +  im + ' ' + ot) like '*" + Replace(UCase(TextBox1.Text), "'", "''") + "*'"
+        Me.AnketaBindingSource.Filter = "(snils) like '" + EscapeLike(Replace(UCase(TextBox1.Text), "'", "''")) + "*' or (fa  + ' ' +  im + ' ' + ot) like '*" + EscapeLike(Replace(UCase(TextBox1.Text), "'", "''")) + "*'"
     End Sub
 
     Private Sub AnketaDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles AnketaDataGridView.CellContentClick

@@ -16,7 +16,7 @@ Public Class Select_Rubricator_Form
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' Quotes are doubled so input like O'Neil stays inside the filter's string literal instead
         ' of ending it.
-        Dim search As String = Replace(Trim(TextBox1.Text), "'", "''")
+        Dim search As String = EscapeLike(Replace(Trim(TextBox1.Text), "'", "''"))
         Kl_rubricatorBindingSource.Filter = "kod like '*" & search & "*' or name like '*" & search & "*'"
     End Sub
 

@@ -11,7 +11,7 @@ Public Class Select_local_cat_FAKTForm
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         ' Apostrophes are doubled so typed text cannot close the quoted literal; empty input
         ' becomes '**', matching any non-null value.
-        LOC_CATEGORYBindingSource.Filter = "code like " + "'*" + Replace(Trim(TextBox1.Text), "'", "''") + "*' or name like '*" + Replace(Trim(TextBox1.Text), "'", "''") + "*'" + " or codeCategoryKMSZ like '*" + Replace(Trim(TextBox1.Text), "'", "''") + "*'"
+        LOC_CATEGORYBindingSource.Filter = "code like " + "'*" + EscapeLike(Replace(Trim(TextBox1.Text), "'", "''")) + "*' or name like '*" + EscapeLike(Replace(Trim(TextBox1.Text), "'", "''")) + "*'" + " or codeCategoryKMSZ like '*" + EscapeLike(Replace(Trim(TextBox1.Text), "'", "''")) + "*'"
     End Sub
 
     Private Sub LOC_CATEGORYDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LOC_CATEGORYDataGridView.CellContentClick

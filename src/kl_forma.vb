@@ -24,7 +24,7 @@ Public Class kl_forma
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Quotes are doubled so the text cannot break the filter expression; the wildcards on both
         ' sides match a fragment anywhere in the code or the name.
-        Kl_formaBindingSource.Filter = "kod like '*" & Replace(Trim(TextBox1.Text), "'", "''") & "*' or name like '*" & Replace(Trim(TextBox1.Text), "'", "''") & "*'"
+        Kl_formaBindingSource.Filter = "kod like '*" & EscapeLike(Replace(Trim(TextBox1.Text), "'", "''")) & "*' or name like '*" & EscapeLike(Replace(Trim(TextBox1.Text), "'", "''")) & "*'"
 
     End Sub
 

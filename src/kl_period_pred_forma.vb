@@ -25,8 +25,8 @@ Public Class kl_period_pred_forma
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Quotes are doubled so one typed in the search box stays inside the filter literal; the
         ' text may match anywhere in code or name.
-        Kl_period_predBindingSource.Filter = "kod like '*" & Replace(Trim(TextBox1.Text), "'", "''") & "*' or name like " & _
-                                "'*" & Replace(Trim(TextBox1.Text), "'", "''") & "*'"
+        Kl_period_predBindingSource.Filter = "kod like '*" & EscapeLike(Replace(Trim(TextBox1.Text), "'", "''")) & "*' or name like " & _
+                                "'*" & EscapeLike(Replace(Trim(TextBox1.Text), "'", "''")) & "*'"
     End Sub
 
     Private Sub Kl_period_predBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kl_period_predBindingNavigatorSaveItem.Click

@@ -50,7 +50,7 @@ Public Class kl_rubricator_form
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Doubling quotes keeps input a valid filter literal, e.g. O'Neil becomes 'O''Neil'.
-        Kl_rubricatorBindingSource.Filter = "kod like '*" + Trim(TextBox1.Text).Replace("'", "''") + "*' or name like '*" + Trim(TextBox1.Text).Replace("'", "''") + "*'"
+        Kl_rubricatorBindingSource.Filter = "kod like '*" + EscapeLike(Trim(TextBox1.Text).Replace("'", "''")) + "*' or name like '*" + EscapeLike(Trim(TextBox1.Text).Replace("'", "''")) + "*'"
     End Sub
 
     Private Sub Kl_rubricatorBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Kl_rubricatorBindingNavigatorSaveItem.Click
