@@ -60,6 +60,7 @@ Public Class ANKETA_Edit_Form
     End Sub
 
     Private Sub AnketaDataGridView_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles AnketaDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 0 is the "Документы" button column.
         If AnketaDataGridView.CurrentCell.ColumnIndex = 0 Then
             global_id_anketa = CStr(AnketaDataGridView.Item("id", AnketaDataGridView.CurrentRow.Index).Value)

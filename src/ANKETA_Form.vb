@@ -476,6 +476,7 @@ Public Class ANKETA_Form
     End Sub
 
     Private Sub AnketaDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles AnketaDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 1 is the "Документы" button column. The person's key is taken from the id column,
         ' which is bound to n.
         If AnketaDataGridView.CurrentCell.ColumnIndex = 1 Then

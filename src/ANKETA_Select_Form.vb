@@ -61,6 +61,7 @@ Public Class ANKETA_Select_Form
     End Sub
 
     Private Sub AnketaDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles AnketaDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.OK
         ' The grid column "id" is bound to field n.
         fakt_id_anketa = CInt(AnketaDataGridView("id", AnketaDataGridView.CurrentCell.RowIndex).Value)

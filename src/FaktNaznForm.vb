@@ -162,6 +162,7 @@ Public Class FaktNaznForm
     End Sub
 
     Private Sub FaktViewDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FaktViewDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' The three sources share one key: Fakt_nazn.id, recipient.id_fakt and ReasonView.id_fakt
         ' all hold the chosen row's id, so one value selects the whole record.
         Me.Fakt_naznBindingSource.Filter = "id = '" & Me.FaktViewDataGridView.Item("id", Me.FaktViewDataGridView.CurrentRow.Index).Value & "'"

@@ -8,6 +8,7 @@ Public Class Select_MSZ_Form
     End Sub
 
     Private Sub LOC_KL_MSZDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LOC_KL_MSZDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 0 is the hidden ID column, so reordering the grid's columns changes which value
         ' gets stored.
         select_LMSZ = LOC_KL_MSZDataGridView.Item(0, LOC_KL_MSZDataGridView.CurrentRow.Index).Value

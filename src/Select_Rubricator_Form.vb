@@ -8,6 +8,7 @@ Public Class Select_Rubricator_Form
     End Sub
 
     Private Sub Kl_rubricatorDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kl_rubricatorDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Dots are removed before storing, so code 1.2.3 is stored as 123.
         select_rubricator = Replace(CStr(Kl_rubricatorDataGridView.Item(1, Kl_rubricatorDataGridView.CurrentCell.RowIndex).Value), ".", "")
         Me.Close()

@@ -11,6 +11,7 @@ Public Class Select_codeProvision_Form
     End Sub
 
     Private Sub Kl_formaDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kl_formaDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         select_form = CStr(Kl_formaDataGridView.Item(1, Kl_formaDataGridView.CurrentCell.RowIndex).Value)
         Me.Close()
     End Sub

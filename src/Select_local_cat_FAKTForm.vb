@@ -15,6 +15,7 @@ Public Class Select_local_cat_FAKTForm
     End Sub
 
     Private Sub LOC_CATEGORYDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LOC_CATEGORYDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 0 is the hidden ID column, so any clicked cell yields the row's ID.
         select_local_category = Replace(LOC_CATEGORYDataGridView.Item(0, LOC_CATEGORYDataGridView.CurrentCell.RowIndex).Value, " ", "")
         Me.Close()

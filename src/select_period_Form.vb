@@ -6,6 +6,7 @@ Public Class select_period_Form
     End Sub
 
     Private Sub Kl_period_predDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kl_period_predDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 1 is the kod column, so the code is stored; clicking any cell's text also
         ' selects.
         Kl_period_pred = CStr(Kl_period_predDataGridView.Item(1, Kl_period_predDataGridView.CurrentCell.RowIndex).Value)
