@@ -8,7 +8,7 @@ Public Class ANKETA_Form
     End Sub
 
     ''' <summary>
-    ''' Saves pending edits on close. Any save error is ignored so the form still closes.
+    ''' Saves pending edits on close. On a save error the user is asked whether to close without saving.
     ''' </summary>
     Private Sub ANKETA_Form_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -17,6 +17,9 @@ Public Class ANKETA_Form
             Me.AnketaBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataSet)
         Catch ex As Exception
+            If MessageBox.Show("Не удалось сохранить изменения: " & ex.Message & vbCrLf & "Закрыть без сохранения?", "Ошибка сохранения", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.No Then
+                e.Cancel = True
+            End If
         End Try
 
     End Sub
@@ -72,6 +75,7 @@ Public Class ANKETA_Form
             Me.AnketaBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataSet)
         Catch ex As Exception
+            MessageBox.Show("Не удалось сохранить изменения: " & ex.Message, "Ошибка сохранения", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -91,6 +95,7 @@ Public Class ANKETA_Form
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        If AnketaDataGridView.CurrentRow Is Nothing Then Exit Sub
         Dim otvet As Windows.Forms.DialogResult = MessageBox.Show("Вы действительно хотите удалить данную запись?", "Удаление застрахованного лица", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         If otvet = DialogResult.Yes Then
             ' Deletes by the n value of the current row directly in the database, then refills so

@@ -110,6 +110,7 @@ Public Class Posatv_Form
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        If PostavDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' Questionnaires are deleted from the database at once. The supplier row itself goes only
         ' when UpdateAll runs on save or close.
         AnketaTableAdapter.DeleteAll(PostavDataGridView.Item(0, PostavDataGridView.CurrentRow.Index).Value)
