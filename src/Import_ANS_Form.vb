@@ -107,7 +107,7 @@ Public Class Import_ANS_Form
                         snils = Nothing
                         soname = Replace(UCase(LL.Element("Фамилия").Value), "'", "''")
                         f = Replace(UCase(LL.Element("Имя").Value), "'", "''")
-                        i = Replace(UCase(LL.Element("Отчество").Value), "'", "''")
+                        i = Replace(UCase(CStr(LL.Element("Отчество"))), "'", "''")
                         dr = Replace(LL.Element("ДатаРождения").Value, "'", "''")
                         resultat = Replace(CStr(LL.Element("РезультатИдентификации").Element("Статус")), "'", "''")
                         indI += 1
@@ -145,7 +145,7 @@ Public Class Import_ANS_Form
                         snils = Nothing
                         soname = Replace(UCase(LL.Element("Фамилия").Value), "'", "''")
                         f = Replace(UCase(LL.Element("Имя").Value), "'", "''")
-                        i = Replace(UCase(LL.Element("Отчество").Value), "'", "''")
+                        i = Replace(UCase(CStr(LL.Element("Отчество"))), "'", "''")
                         dr = Replace(LL.Element("ДатаРождения").Value, "'", "''")
                         resultat = Replace(CStr(LL.Element("РезультатВалидации").Element("Статус")), "'", "''")
                         indV += 1

@@ -36,12 +36,12 @@ Public Class Import_otvet_ans_ident_Form
                     znach2 += 1
                     ProgressBar1.Value = znach2
                     Application.DoEvents()
-                    ' Every element read here, including the МестоРождения parts, must be present,
+                    ' Every element read here but Отчество, including the МестоРождения parts, must be present,
                     ' or .Value on Nothing throws.
                     xCount1 = xe2.Element("ИдентификаторЗапроса").Value
                     familia = xe2.Element("Фамилия").Value
                     imya = xe2.Element("Имя").Value
-                    otch = xe2.Element("Отчество").Value
+                    otch = If(CStr(xe2.Element("Отчество")), "")
                     data_rog = xe2.Element("ДатаРождения").Value
                     mesto = xe2.Element("МестоРождения").Element("ГородРождения").Value
                     rayon = xe2.Element("МестоРождения").Element("РайонРождения").Value
