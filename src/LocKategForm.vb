@@ -44,7 +44,7 @@ Public Class LocKategForm
                 Me.LOC_CATEGORYBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.LocMSZ_DataSet)
             Catch ex As Exception
-                MessageBox.Show("Ошибка! Не заполнены обязательные поля", "Ошибка сохранения данных", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                MessageBox.Show("Ошибка! " & ex.Message, "Ошибка сохранения данных", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return
             End Try
 
