@@ -38,6 +38,12 @@ Public Class LocalRegisterTests
         Assert.Equal("c2", TestDb.Scalar("SELECT id_LOC_CATEGORY FROM LOC_sub_Category WHERE ID_LOC_MSZ = '2'"))
         Assert.Equal({2L, 2L, 2L}, {"LOC_sub_istFIN", "LOC_sub_NPA", "LOC_sub_territories"}.Select(Function(t) CLng(TestDb.Scalar("SELECT COUNT(*) FROM " & t))))
         Assert.Equal(#12/31/2030#, CDate(TestDb.Scalar("SELECT dateexpiration FROM LOC_KL_MSZ WHERE ID = '1'")).Date)
+        ' The other version's importer refuses the file rather than import nothing and report success.
+        If version = "1.0.2" Then
+            Assert.Throws(Of Xml.XmlException)(Sub() Call New ImportLocKMSZ_103().xml_im(path, False))
+        Else
+            Assert.Throws(Of Xml.XmlException)(Sub() Call New ImportLocKMSZ().xml_im(path, False))
+        End If
     End Sub
 
     ' A new category is added beside an existing one; a failed save would end in a message box.

@@ -97,7 +97,7 @@ Public Class PersonsTests
             "</ИдентификаторЗапроса><СНИЛС>" & snils & "</СНИЛС><Фамилия>Ф</Фамилия><Имя>И</Имя><Отчество>О</Отчество><ДатаРождения>01.01.1980</ДатаРождения>" &
             "<РезультатВалидации><Статус>" & status & "</Статус><Пояснение>нет</Пояснение></РезультатВалидации></Валидация_ответ>"
         IO.File.WriteAllText(path, "<?xml version=""1.0"" encoding=""windows-1251""?><ФайлПФР>" & answer("1", "112-233-445 95", "СНИЛС ПОДТВЕРЖДЕН") &
-                             answer("999", "000-000-000 00", "СНИЛС НЕ НАЙДЕН") & "</ФайлПФР>", Text.Encoding.GetEncoding(1251))
+                             answer("999", "000-000-000 00", "СНИЛС НЕ НАЙДЕН").Replace("<Отчество>О</Отчество>", "") & "</ФайлПФР>", Text.Encoding.GetEncoding(1251))
         Dim form As New Import_otvet_ans_Form()
         form.Show()
         form.OpenFileDialog1.FileName = path
@@ -107,7 +107,8 @@ Public Class PersonsTests
         Next
 
         Assert.True(anketa.GetData(1)(0).verif)
-        Assert.Equal({"000-000-000 00|СНИЛС НЕ НАЙДЕН"}, datat.Rows.Cast(Of DataRow)().Select(Function(r) r("Снилс") & "|" & r("Статус")).ToArray())
+        ' The failed answer has no Отчество, as for a person who has none.
+        Assert.Equal({"000-000-000 00||СНИЛС НЕ НАЙДЕН"}, datat.Rows.Cast(Of DataRow)().Select(Function(r) r("Снилс") & "|" & r("Отчество") & "|" & r("Статус")).ToArray())
         Assert.StartsWith("000-000-000 00;", IO.File.ReadAllText(path & "_error_log.csv", Text.Encoding.GetEncoding(1251)))
     End Sub
 

@@ -69,6 +69,10 @@ Public Class SuppliersClassifiersTests
         Dim saved = New DataSetTableAdapters.kl_mszTableAdapter().GetData()
         Assert.Equal({"01.01|Раздел один|первый", "01.02|Раздел два|второй"}, saved.Select(Function(r) r.kod & "|" & r.name & "|" & r.prim).ToArray())
         Assert.Equal(2, form.Kl_mszDataGridView.Rows.Count)
+        ' A bracket in the search text is searched for literally.
+        form.TextBox1.Text = "["
+        form.Button2.PerformClick()
+        Assert.Equal(0, form.Kl_mszDataGridView.Rows.Count)
         form.Close()
         IO.File.Delete(path)
     End Sub
