@@ -17,7 +17,7 @@ Public Class Import_otvet_ans_ident_Form
             datat.Columns.Add("ДатаРождения", GetType(String))
             datat.Columns.Add("Статус", GetType(String))
             datat.Columns.Add("Пояснение", GetType(String))
-            Dim familia, imya, otch, data_rog, qwq As String
+            Dim familia, imya, otch, data_rog, snils As String
 
 
             For Each sPath As String In OpenFileDialog1.FileNames
@@ -47,13 +47,13 @@ Public Class Import_otvet_ans_ident_Form
                     rayon = xe2.Element("МестоРождения").Element("РайонРождения").Value
                     oblast = xe2.Element("МестоРождения").Element("ОбластьРождения").Value
                     statut = xe2.Element("РезультатИдентификации").Element("Статус").Value
-                    qwq = ""
-                    ' Only an identified reply supplies a СНИЛС; otherwise qwq stays empty, so
+                    snils = ""
+                    ' Only an identified reply supplies a СНИЛС; otherwise snils stays empty, so
                     ' failure rows and log lines have an empty first column.
                     If statut = "ИДЕНТИФИЦИРОВАН" Then
-                        qwq = xe2.Element("РезультатИдентификации").Element("СНИЛС").Value
+                        snils = xe2.Element("РезультатИдентификации").Element("СНИЛС").Value
                         Try
-                            AnketaTableAdapter.UpdateIdentifikacia(qwq, xCount1)
+                            AnketaTableAdapter.UpdateIdentifikacia(snils, xCount1)
                         Catch ex As Exception
 
                             ' Any failure of the update stops all remaining replies and files;
@@ -64,14 +64,14 @@ Public Class Import_otvet_ans_ident_Form
 
                     Else
                         ' Six values for seven columns, so Пояснение stays empty.
-                        datat.Rows.Add(qwq, familia, imya, otch, data_rog, statut)
+                        datat.Rows.Add(snils, familia, imya, otch, data_rog, statut)
                         ' Six fields with no explanation, unlike the validation log; same
                         ' appending, code page 1251 and CR line end.
-                        System.IO.File.AppendAllText(sPath & "_error_log.csv", qwq & ";" & familia & ";" & imya & ";" & otch & ";" & data_rog & ";" & statut & vbCr, Encoding.GetEncoding(1251))
+                        System.IO.File.AppendAllText(sPath & "_error_log.csv", snils & ";" & familia & ";" & imya & ";" & otch & ";" & data_rog & ";" & statut & vbCr, Encoding.GetEncoding(1251))
                         err = 1
                     End If
 
-                    System.IO.File.AppendAllText(sPath & "_log.csv", qwq & ";" & familia & ";" & imya & ";" & otch & ";" & data_rog & ";" & statut & vbCr, Encoding.GetEncoding(1251))
+                    System.IO.File.AppendAllText(sPath & "_log.csv", snils & ";" & familia & ";" & imya & ";" & otch & ";" & data_rog & ";" & statut & vbCr, Encoding.GetEncoding(1251))
 
                 Next xe2
             Next sPath
