@@ -64,8 +64,8 @@ Public Class Add_anketa_form
 
     Private Sub FaTextBox_TextChanged(sender As Object, e As System.EventArgs) Handles FaTextBox.TextChanged
         ' Only the last character is tested, by looking it up in the allowed set. Empty text gives
-        ' an empty string, which is found, so nothing is cut. Cutting a character sets Text and raises this
-        ' event again, so several bad trailing characters are removed one at a time.
+        ' an empty string, which is found, so nothing is cut. Cutting a character sets Text and
+        ' raises this event again, so several bad trailing characters are removed one at a time.
         If "ЯЧСМИТЬБЮЭЖДЛОРПАВЫФЙЦУКЕНГШЩЗХЪЁ -".Contains(UCase(Strings.Right(FaTextBox.Text, 1))) Then
             'do nothing
         Else : Try

@@ -221,14 +221,10 @@ met:
                 'добавочка
                 Dim KBK As String = elem.Element(ns + "KBKCode").Value
 
-                Try
-                    ' The measure row is written after its child rows. CDate parses with the
-                    ' current culture, and any failure here is passed to the outer Catch and counted in err.
-                    LOC_KL_MSZTableAdapter.Insert(idloc, codeloc, titleloc, CDate(dateb), datee, periodK, codeimMSZ1, codemsz, prform, npa, KBK, "Импортировано", Nothing, id_postav, estim)
-                Catch ex As Exception
-                    Throw
-
-                End Try
+                ' The measure row is written after its child rows. CDate parses with the
+                ' current culture, and any failure here is passed to the outer Catch and counted
+                ' in err.
+                LOC_KL_MSZTableAdapter.Insert(idloc, codeloc, titleloc, CDate(dateb), datee, periodK, codeimMSZ1, codemsz, prform, npa, KBK, "Импортировано", Nothing, id_postav, estim)
             Catch ex As Exception
                 MessageBox.Show("Ошибка загрузки файла локальной МСЗ: " & ex.ToString, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 err = err + 1

@@ -233,15 +233,11 @@ next_two:
                 KBKCode = rootElement.Element(typeNS10 + "KBKCode").Value
 
                 'ЗАПОЛНЕНИЕ ГЛАВНОЙ ТАБЛИЦЫ
-                Try
-                    ' The main row is written last, after its child rows. A failure here,
-                    ' including an unparsable dateEnact, goes to the outer handler, which counts it
-                    ' in err; the child rows stay in place. id_proc is never assigned, so it is always
-                    ' passed as Nothing.
-                    Me.LOC_KL_MSZTableAdapter.Insert(id_new, ID, ID_VID, CDate(ID_POSTUP), dateEnd, ID_SECT, codePartKMSZ, codeMSZ, codeProvisionForm, codeLevelNPA, KBKCode, "Импортировано", id_proc, id_postav, ID_SPR)
-                Catch ex As Exception
-                    Throw
-                End Try
+                ' The main row is written last, after its child rows. A failure here, including
+                ' an unparsable dateEnact, goes to the outer handler, which counts it in err; the
+                ' child rows stay in place. id_proc is never assigned, so it is always passed as
+                ' Nothing.
+                Me.LOC_KL_MSZTableAdapter.Insert(id_new, ID, ID_VID, CDate(ID_POSTUP), dateEnd, ID_SECT, codePartKMSZ, codeMSZ, codeProvisionForm, codeLevelNPA, KBKCode, "Импортировано", id_proc, id_postav, ID_SPR)
 
             Catch ex As Exception
                 MessageBox.Show("Ошибка загрузки файла локальной МСЗ: " & ex.ToString, "ОШИБКА!", MessageBoxButtons.OK, MessageBoxIcon.Error)
