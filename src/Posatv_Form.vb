@@ -1,6 +1,5 @@
 Public Class Posatv_Form
     'поставщик
-    Private kod_postav_from_button As Boolean
 
     Private Sub Posatv_Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -22,7 +21,7 @@ Public Class Posatv_Form
             ' Grid columns are read by index: 0 id, 1 name, 2 region, 3 supplier code, 4 export
             ' number. Reordering the columns changes what these globals get.
             id_postav = PostavDataGridView.Item(0, PostavDataGridView.CurrentRow.Index).Value
-            If Not kod_postav_from_button Then kod_postav = PostavDataGridView.Item(3, PostavDataGridView.CurrentRow.Index).Value
+            kod_postav = PostavDataGridView.Item(3, PostavDataGridView.CurrentRow.Index).Value
             kod_region = PostavDataGridView.Item(2, PostavDataGridView.CurrentRow.Index).Value
             name_posatv = PostavDataGridView.Item(1, PostavDataGridView.CurrentRow.Index).Value
             number_export = (Format(Val(PostavDataGridView.Item(4, PostavDataGridView.CurrentRow.Index).Value), "00"))
@@ -64,10 +63,10 @@ Public Class Posatv_Form
             global_number_export = Format(Val(PostavDataGridView.Item(4, PostavDataGridView.CurrentRow.Index).Value), "000")
             number_export = (Format(Val(PostavDataGridView.Item(4, PostavDataGridView.CurrentRow.Index).Value), "00"))
             ' Closing raises FormClosing, which saves again and reassigns these globals from the
-            ' current row, all but the short kod_postav.
-            kod_postav_from_button = True
+            ' current row; the short kod_postav is put back after it.
+            Dim kod_short As String = kod_postav
             Me.Close()
-            kod_postav_from_button = False
+            kod_postav = kod_short
         Catch ex As Exception
 
         End Try
