@@ -62,7 +62,7 @@ Public Class Import_otvet_ans1_Form
 
                     fam = sql_str(xelem.Element("Фамилия").Value)
                     im = sql_str(xelem.Element("Имя").Value)
-                    ot = sql_str(If(xelem.Element("Отчество") Is Nothing, "", xelem.Element("Отчество").Value))
+                    ot = sql_str(If(CStr(xelem.Element("Отчество")), ""))
                     dr = sql_str(xelem.Element("ДатаРождения").Value)
                     pol = sql_str(xelem.Element("Пол").Value)
                     rezult = xelem.Element("РезультатВалидации").Element("Статус").Value

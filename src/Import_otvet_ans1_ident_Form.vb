@@ -62,7 +62,7 @@ Public Class Import_otvet_ans1_ident_Form
                     id_zapros = xelem.Element("ИдентификаторЗапроса").Value
                     fam = sql_str(xelem.Element("Фамилия").Value)
                     im = sql_str(xelem.Element("Имя").Value)
-                    ot = sql_str(If(xelem.Element("Отчество")?.Value, ""))
+                    ot = sql_str(If(CStr(xelem.Element("Отчество")), ""))
                     dr = sql_str(xelem.Element("ДатаРождения").Value)
                     pol = sql_str(xelem.Element("Пол").Value)
                     rezult = xelem.Element("РезультатИдентификации").Element("Статус").Value
