@@ -141,10 +141,9 @@ Public Class ANKETA_Form
             Anketa_vigTableAdapter1.Fill(DataSet.anketa_vig, id_postav)
             Dim Kol As Integer = Anketa_vigBindingSource.Count
             Dim chnum_stop2 As Integer
-            ' Kol / chislo_v_file is floating-point division, and assigning it to Integer rounds
-            ' to the nearest whole number rather than truncating. Example: Kol = 23000 gives
+            ' Kol \ chislo_v_file is the number of full files. Example: Kol = 23000 gives
             ' chnum_stop = 2 and chnum_stop2 = 3000.
-            Dim chnum_stop As Integer = Kol / chislo_v_file
+            Dim chnum_stop As Integer = Kol \ chislo_v_file
             chnum_stop2 = Kol - chnum_stop * chislo_v_file
 
             If Kol > 0 Then
@@ -260,7 +259,7 @@ Public Class ANKETA_Form
                 Anketa_vigTableAdapter1.Fill(DataSet.anketa_vig, id_postav)
                 Dim Kol As Integer = Anketa_vigBindingSource.Count
 
-                Dim chnum_stop As Integer = Kol / chislo_v_file
+                Dim chnum_stop As Integer = Kol \ chislo_v_file
                 Dim chnum_stop2 As Integer = Kol - chnum_stop * chislo_v_file
 
 
@@ -289,7 +288,7 @@ Public Class ANKETA_Form
                             ' Name, sex and place-of-birth values are written in upper case.
                             xmlWr2.WriteElementString("Фамилия", UCase(Anketa_vigDataGridView.Item(2, I).Value))
                             xmlWr2.WriteElementString("Имя", UCase(Anketa_vigDataGridView.Item(3, I).Value))
-                            xmlWr2.WriteElementString("Отчество", UCase(Anketa_vigDataGridView.Item(4, I).Value))
+                            xmlWr2.WriteElementString("Отчество", UCase(IIf(IsDBNull(Anketa_vigDataGridView.Item(4, I).Value), "", Anketa_vigDataGridView.Item(4, I).Value)))
                             xmlWr2.WriteElementString("ДатаРождения", Anketa_vigDataGridView.Item(5, I).Value)
                             xmlWr2.WriteElementString("Пол", UCase(Anketa_vigDataGridView.Item(6, I).Value))
                             xmlWr2.WriteStartElement("МестоРождения")

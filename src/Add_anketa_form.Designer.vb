@@ -359,7 +359,7 @@ Partial Class Add_anketa_form
         '
         'VedomTextBox
         '
-        Me.VedomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AnketaBindingSource, "fa", True))
+        Me.VedomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AnketaBindingSource, "vedom", True))
         Me.VedomTextBox.Location = New System.Drawing.Point(111, 30)
         Me.VedomTextBox.Name = "VedomTextBox"
         Me.VedomTextBox.Size = New System.Drawing.Size(200, 20)

@@ -29,23 +29,31 @@ Public Class Check_Form
         file = file_
         reader = XmlReader.Create(file, settings)
         n_str = 2
-        While reader.Read()
-            Try
-                If reader.NodeType = XmlNodeType.Element Then
-                    n_str = n_str + 1
-                End If
-            Catch ex As Exception
-            End Try
-        End While
+        Try
+            While reader.Read()
+                Try
+                    If reader.NodeType = XmlNodeType.Element Then
+                        n_str = n_str + 1
+                    End If
+                Catch ex As Exception
+                End Try
+            End While
+        Catch ex As XmlException
+            ' A file that is not well-formed is one error of its own; the other files are still checked.
+            err_text = err_text + "В строке " & ex.LineNumber & ".  " & "ERROR: " + ex.Message + "~"
+            System.IO.File.AppendAllText(file + "_.protokol", "ERROR: " + ex.Message + vbCr, System.Text.Encoding.GetEncoding(1251))
+            err = err + 1
+            Exit Sub
+        End Try
 
         Dim xml_doc As Xml.XmlDocument
         xml_doc = New XmlDocument
         ' This stops the document from fetching external DTDs or entities while loading.
         xml_doc.XmlResolver = Nothing
         xml_doc.Load(file_)
-        ' The comparison ignores case and uses the text of the root's first child. If the root is
-        ' not ФайлПФР, Item(0) is Nothing and this line throws.
-        If Path.GetFileName(file).ToUpper <> xml_doc.SelectNodes("ФайлПФР").Item(0).ChildNodes(0).InnerText.ToUpper Then
+        ' The comparison ignores case and uses the text of the root's first child. A root other
+        ' than ФайлПФР, already a schema error, gives Nothing, which never matches the name.
+        If Path.GetFileName(file).ToUpper <> xml_doc.SelectNodes("ФайлПФР").Item(0)?.ChildNodes(0)?.InnerText.ToUpper Then
             err = err + 1
             err_text = err_text + "Тэг ""ИмяФайла"" не совпадает с именем проверяемого файла"
         End If
@@ -63,20 +71,28 @@ Public Class Check_Form
         ' This is the same check as ident, but element counting starts at 3, so reported lines are
         ' one higher.
         n_str = 3
-        While reader.Read()
-            Try
-                If reader.NodeType = XmlNodeType.Element Then
-                    n_str = n_str + 1
-                End If
-            Catch ex As Exception
-            End Try
-        End While
+        Try
+            While reader.Read()
+                Try
+                    If reader.NodeType = XmlNodeType.Element Then
+                        n_str = n_str + 1
+                    End If
+                Catch ex As Exception
+                End Try
+            End While
+        Catch ex As XmlException
+            ' A file that is not well-formed is one error of its own; the other files are still checked.
+            err_text = err_text + "В строке " & ex.LineNumber & ".  " & "ERROR: " + ex.Message + "~"
+            System.IO.File.AppendAllText(file + "_.protokol", "ERROR: " + ex.Message + vbCr, System.Text.Encoding.GetEncoding(1251))
+            err = err + 1
+            Exit Sub
+        End Try
 
         Dim xml_doc As Xml.XmlDocument
         xml_doc = New XmlDocument
         xml_doc.XmlResolver = Nothing
         xml_doc.Load(file_)
-        If Path.GetFileName(file).ToUpper <> xml_doc.SelectNodes("ФайлПФР").Item(0).ChildNodes(0).InnerText.ToUpper Then
+        If Path.GetFileName(file).ToUpper <> xml_doc.SelectNodes("ФайлПФР").Item(0)?.ChildNodes(0)?.InnerText.ToUpper Then
             err = err + 1
             err_text = err_text + "Тэг ""ИмяФайла"" не совпадает с именем проверяемого файла"
         End If

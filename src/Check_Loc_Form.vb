@@ -52,9 +52,15 @@ Public Class Check_Loc_Form
         reader = XmlReader.Create(file, booksSettings)
         n_str = 4
         ' Reading to the end is what raises the validation events; a malformed file throws from
-        ' Read instead.
-        While reader.Read()
-        End While
+        ' Read instead, and that counts as one error of this file.
+        Try
+            While reader.Read()
+            End While
+        Catch ex As XmlException
+            err_text = err_text + "В строке " & ex.LineNumber & ".  " & "ERROR: " + ex.Message + "~"
+            System.IO.File.AppendAllText(file + "_.protokol", "ERROR: " + ex.Message + vbCr, System.Text.Encoding.GetEncoding(1251))
+            err = err + 1
+        End Try
         reader.Close()
 
     End Sub

@@ -89,12 +89,11 @@ Public Class ImportLocKMSZ
                 Dim codeloc As String = elem.Element(ns + "code").Value 'Код меры в рамках органа власти/опорная мера/мера федерального уровня
                 Dim titleloc As String = elem.Element(ns + "title").Value 'Наименование меры
                 Dim dateb As String = elem.Element(ns + "dateEnact").Value 'дата ввода в действие
-                Dim datee As Date = Nothing 'дата окончания действия
+                Dim datee As System.Nullable(Of Date) = Nothing 'дата окончания действия
                 'проверка, если нет даты
                 Try
-                    ' A missing element or an unparsable date leaves datee at Date's default
-                    ' value.
-                    datee = elem.Element(ns + "dateExpiration").Value
+                    ' A missing element or an unparsable date leaves datee empty, stored as null.
+                    datee = CDate(elem.Element(ns + "dateExpiration").Value)
                 Catch ex As Exception
                     datee = Nothing
                 End Try

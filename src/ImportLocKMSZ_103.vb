@@ -70,7 +70,7 @@ Public Class ImportLocKMSZ_103
             Try
                 Dim ID, id_new, ID_SPR, ID_POSTUP, ID_VID, ID_SECT, codePartKMSZ, codeMSZ, codeProvisionForm, codeLevelNPA, KBKCode As String
                 Dim id_proc As System.Nullable(Of Integer)
-                Dim dateEnd As Date
+                Dim dateEnd As System.Nullable(Of Date)
 
                 '''''''''''''''''''''''''''''''''''''''''
                 ''' формирование нового ИД для меры
@@ -93,7 +93,7 @@ Public Class ImportLocKMSZ_103
                 'дата утраты силы локальной меры
                 dateEnd = New Date
                 ' A missing dateExpiration element throws when .Value is read, and the date falls
-                ' back to Nothing, which is Date.MinValue.
+                ' back to Nothing, stored as null.
                 Try
                     dateEnd = CDate(rootElement.Element(typeNS10 + "dateExpiration").Value)
                 Catch ex As Exception

@@ -177,6 +177,9 @@ Public Class Import_ANS_Form
 
             End Select
         Catch ex As Exception
+            ' A file that fails to load counts as an erroneous file, and the list names it.
+            kol_error_file += 1
+            ListBox1.Items.Add("Ошибка! Файл не загружен: " & IO.Path.GetFileName(file) & "; ")
         End Try
 
 

@@ -107,8 +107,8 @@ Public Class Import_FaktNazn_step2_Form
                         If IsNumeric(Item) Then s_1 = s_1 & Item
                     Next
                     ' Keeps only the digits and formats them as an insurance number, e.g. "123 456
-                    ' 789 01" becomes "123-456-789 01".
-                    s_1 = Strings.Left(s_1, 3) & "-" & Mid$(s_1, 4, 3) & "-" & Mid$(s_1, 7, 3) & " " & Mid$(s_1, 10, 2)
+                    ' 789 01" becomes "123-456-789 01". A cell with no digits stays empty.
+                    If s_1 <> "" Then s_1 = Strings.Left(s_1, 3) & "-" & Mid$(s_1, 4, 3) & "-" & Mid$(s_1, 7, 3) & " " & Mid$(s_1, 10, 2)
                 End If
             Catch ex As Exception
 
@@ -120,7 +120,7 @@ Public Class Import_FaktNazn_step2_Form
                     For Each Item As String In DataGridView1.Item(n_snils2, row_index).Value
                         If IsNumeric(Item) Then s_2 = s_2 & Item
                     Next
-                    s_2 = Strings.Left(s_2, 3) & "-" & Mid$(s_2, 4, 3) & "-" & Mid$(s_2, 7, 3) & " " & Mid$(s_2, 10, 2)
+                    If s_2 <> "" Then s_2 = Strings.Left(s_2, 3) & "-" & Mid$(s_2, 4, 3) & "-" & Mid$(s_2, 7, 3) & " " & Mid$(s_2, 10, 2)
                 End If
             Catch ex As Exception
 
@@ -224,6 +224,8 @@ Public Class Import_FaktNazn_step2_Form
                     Case "1"
                         s_c22 = 1
                     Case "0"
+                        s_c22 = 0
+                    Case Else
                         s_c22 = 0
                 End Select
             Catch ex As Exception

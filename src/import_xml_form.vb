@@ -172,6 +172,9 @@ Public Class Import_xml_Form
             End Select
 
         Catch ex As Exception
+            ' A file that fails to load counts as an erroneous file, like one that fails the check.
+            kol_error_file += 1
+            ListBox1.Items.Add("Ошибка! Файл не загружен: " + IO.Path.GetFileName(file) + "; ")
             Exit Sub
         End Try
 
@@ -211,7 +214,7 @@ Public Class Import_xml_Form
 
         For Each f1 As String In OpenFileDialog1.FileNames
             err = 0
-
+            ident(f1)
             If err = 0 Then
                 zagr(f1)
             Else

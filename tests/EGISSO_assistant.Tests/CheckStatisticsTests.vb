@@ -51,11 +51,21 @@ Public Class CheckStatisticsTests
         Dim broken = RequestFile("VALIDATION-REQ-031-P1-01-002.xml", vbCrLf, Validation.Where(Function(x) Not x.StartsWith("СНИЛС")).ToArray())
         check.valid(broken)
         Assert.StartsWith("ERROR: ", IO.File.ReadAllText(broken & "_.protokol", Text.Encoding.GetEncoding(1251)))
+
+        ' A file that is not well-formed, or has another root, is reported as an error of its own.
+        Dim malformed = ident.Replace("-001.xml", "-002.xml")
+        IO.File.WriteAllText(malformed, "<ФайлПФР><ИмяФайла>")
+        check.ident(malformed)
+        Dim otherRoot = valid.Replace("-001.xml", "-003.xml")
+        IO.File.WriteAllText(otherRoot, "<Файл><ИмяФайла>" & IO.Path.GetFileName(otherRoot) & "</ИмяФайла></Файл>")
+        check.valid(otherRoot)
+        Assert.All({malformed, otherRoot}, Sub(f) Assert.StartsWith("ERROR: ", IO.File.ReadAllText(f & "_.protokol", Text.Encoding.GetEncoding(1251))))
     End Sub
 
     <Fact>
     Public Sub RequestStatisticsCountPersonsAndSuppliersOfTheLoadedFiles()
         TestDb.Fresh()
+        IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "req.xsd"), Path.Combine(Path.GetDirectoryName(GetType(Check_Form).Assembly.Location), "req.xsd"), True)
         Dim form As New Import_xml_Form()
         form.Show()
         form.OpenFileDialog1.FileName = RequestFile("VALIDATION-REQ-031-P1-01-001.xml", vbCrLf, Validation)
@@ -66,6 +76,27 @@ Public Class CheckStatisticsTests
         Assert.Equal({"Всего файлов для загрузки: 1", "из них загружено: 1", "ошибочных: 0",
                       "Всего загружено уникальных ЗЛ: 1", "Количество поставщиков: 2"}, form.ListBox1.Items.Cast(Of String)())
         Assert.Equal(2, form.DataSet.import_table.Count)
+        ' A file that fails req.xsd is not loaded and counts as erroneous.
+        form.OpenFileDialog1.FileName = RequestFile("VALIDATION-REQ-031-P3-01-001.xml", vbCrLf, Validation.Where(Function(x) Not x.StartsWith("Пол")).ToArray())
+        form.Button3.PerformClick()
+        Assert.Equal({"из них загружено: 0", "ошибочных: 1"}, form.ListBox1.Items.Cast(Of String)().Skip(2).Take(2))
+        Assert.Equal(2, form.DataSet.import_table.Count)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AnswerStatisticsLoadAnAnswerAndCountAMalformedFileAsErroneous()
+        TestDb.Fresh()
+        Dim form As New Import_ANS_Form()
+        form.Show()
+        Dim good = RequestFile("VALIDATION-ANS-031-P1-01-001.xml", "", "Валидация_ответ>", "СНИЛС=123-456-789 01", "Фамилия=Иванов", "Имя=Иван",
+                               "ДатаРождения=02.01.1980", "РезультатВалидации>", "Статус=ВАЛИДИРОВАН", "<", "<")
+        form.OpenFileDialog1.FileName = good
+        form.Button3.PerformClick()
+        Assert.Equal("ИВАНОВ|VALIDATION|ВАЛИДИРОВАН", TestDb.Scalar("SELECT f || '|' || tip || '|' || result FROM import_table"))
+        IO.File.WriteAllText(good, "<ФайлПФР><Валидация_ответ>")
+        form.Button3.PerformClick()
+        Assert.Equal({"из них загружено: 0", "ошибочных: 1"}, form.ListBox1.Items.Cast(Of String)().Skip(2).Take(2))
         form.Close()
     End Sub
 

@@ -164,6 +164,8 @@ Public Class FactsTests
             ";;lmsz-1;cat-1;10.01.2024;01.02.2024;;1;c0;01;1;0;x;y;01",
             "111-222-333 44;555-666-777 88;lmsz-1;cat-1;10.01.2024;01.02.2024;;1;c1;01;100,5;0;x;y;01",
             "555-666-777 88;;lmsz-1;cat-1;11.01.2024;02.02.2024;31.12.2024;0;c2;02;3;1;x;y;02",
+            "999-888-777 66;;lmsz-1;cat-1;11.01.2024;02.02.2024;;0;c4;02;3;;x;y;02",
+            " ; ;lmsz-1;cat-1;10.01.2024;01.02.2024;;1;c5;01;1;0;x;y;01",
             ";;lmsz-1;cat-1;10.01.2024;01.02.2024;;1;c3;01;1;0;x;y;01"}, Text.Encoding.GetEncoding(1251))
         Dim shown = Answer()
         Dim step1 As New faktNazn_import_Form()
@@ -178,7 +180,8 @@ Public Class FactsTests
         step2.Button2.PerformClick()
         step1.Dispose()
         Assert.Equal({"ЗАГРУЗКА ДАННЫХ"}, shown)
-        Assert.Equal("C1;C2", TestDb.Scalar("select group_concat(criteria, ';') from fakt_nazn"))
+        ' A blank monetization cell gives 0, not the row before's 1; cells of blanks carry no SNILS.
+        Assert.Equal("C1 0;C2 1;C4 0", TestDb.Scalar("select group_concat(criteria || ' ' || monetization, ';') from fakt_nazn"))
         Assert.Equal("1;2", TestDb.Scalar("select group_concat(id_anketa, ';') from recipient"))
     End Sub
 

@@ -38,6 +38,7 @@ Public Class LocalRegisterTests
         Assert.Equal("c2", TestDb.Scalar("SELECT id_LOC_CATEGORY FROM LOC_sub_Category WHERE ID_LOC_MSZ = '2'"))
         Assert.Equal({2L, 2L, 2L}, {"LOC_sub_istFIN", "LOC_sub_NPA", "LOC_sub_territories"}.Select(Function(t) CLng(TestDb.Scalar("SELECT COUNT(*) FROM " & t))))
         Assert.Equal(#12/31/2030#, CDate(TestDb.Scalar("SELECT dateexpiration FROM LOC_KL_MSZ WHERE ID = '1'")).Date)
+        Assert.IsType(Of DBNull)(TestDb.Scalar("SELECT dateexpiration FROM LOC_KL_MSZ WHERE ID = '2'"))
         ' The other version's importer refuses the file rather than import nothing and report success.
         If version = "1.0.2" Then
             Assert.Throws(Of Xml.XmlException)(Sub() Call New ImportLocKMSZ_103().xml_im(path, False))
@@ -103,6 +104,10 @@ Public Class LocalRegisterTests
         check.loc(broken)
         Assert.False(IO.File.Exists(good & "_.protokol"))
         Assert.Contains("ERROR", IO.File.ReadAllText(broken & "_.protokol"))
+        Dim malformed = IO.Path.Combine(dir, "0451_10.05.I_003.XML")
+        IO.File.WriteAllText(malformed, IO.File.ReadAllText(good).Substring(0, 200))
+        check.loc(malformed)
+        Assert.Contains("ERROR", IO.File.ReadAllText(malformed & "_.protokol"))
     End Sub
 
 End Class

@@ -62,6 +62,25 @@ Public Class PersonsTests
         Next
     End Sub
 
+    ' 16000 persons, none with a patronymic: each request goes into a file of 10000 and one of 6000, whose header says so.
+    <Fact>
+    Public Sub LargeRequestsSplitIntoFilesThatCountTheirOwnRecords()
+        Supplier()
+        TestDb.Scalar("WITH RECURSIVE c(x) AS (SELECT 1 UNION ALL SELECT x + 1 FROM c WHERE x < 16000) " &
+                      "INSERT INTO anketa(SNILS, fa, im, ot, dr, pol, vibor, id_postav) SELECT '112-233-445 95', 'ИВАНОВ', 'ИВАН', NULL, '1980-03-05', 'М', 1, 1 FROM c")
+        Dim dir = Folder()
+        Dim form As New ANKETA_Form()
+        form.Show()
+        form.FolderBrowserDialog1.SelectedPath = dir
+        AnsweringDialogs(Sub() form.ЭкспортОтмеченныхВЗапросНаВАЛИДАЦИЮToolStripMenuItem.PerformClick())
+        AnsweringDialogs(Sub() form.ЭкспорртОтмеченныхВЗапросНаИДЕНТИФИКАЦИЮToolStripMenuItem.PerformClick())
+        form.Close()
+        For Each last In {"VALIDATION-REQ-045-1234-07-002.xml", "IDENTIFICATION-REQ-045-1234-08-002.xml"}
+            Dim header = Xml.Linq.XDocument.Load(IO.Path.Combine(dir, last)).Root
+            Assert.Equal({"6000", "6000"}, {header.Element("КоличествоЗаписейВфайле").Value, CStr(header.Elements().Count() - 5)})
+        Next
+    End Sub
+
     <Fact>
     Public Sub PersonImportOfACsvReportsEveryRowLoaded()
         Supplier()
