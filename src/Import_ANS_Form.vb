@@ -90,9 +90,9 @@ Public Class Import_ANS_Form
         Dim dokum As XDocument = Nothing
         Dim str_() As String
         str_ = Split(IO.Path.GetFileName(file), "-")
-        postav = Replace(str_(3), "'", "''")
 
         Try
+            postav = Replace(str_(3), "'", "''")
             dokum = XDocument.Load(file)
             Dim path_ As String() = Split(str_(0), "\")
             tip = path_(path_.Length - 1)

@@ -80,9 +80,9 @@ Public Class Import_xml_Form
         Dim str As String = ""
         Dim file1 As System.Xml.Linq.XDocument = Nothing
         Dim mass As String() = Split(IO.Path.GetFileName(file), "-")
-        Dim post As String = mass(3).Replace("'", "''")
 
         Try
+            Dim post As String = mass(3).Replace("'", "''")
             file1 = System.Xml.Linq.XDocument.Load(file)
 
             'определяем, какой тип файла загружается

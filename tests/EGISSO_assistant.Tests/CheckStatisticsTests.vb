@@ -76,10 +76,12 @@ Public Class CheckStatisticsTests
         Assert.Equal({"Всего файлов для загрузки: 1", "из них загружено: 1", "ошибочных: 0",
                       "Всего загружено уникальных ЗЛ: 1", "Количество поставщиков: 2"}, form.ListBox1.Items.Cast(Of String)())
         Assert.Equal(2, form.DataSet.import_table.Count)
-        ' A file that fails req.xsd is not loaded and counts as erroneous.
-        form.OpenFileDialog1.FileName = RequestFile("VALIDATION-REQ-031-P3-01-001.xml", vbCrLf, Validation.Where(Function(x) Not x.StartsWith("Пол")).ToArray())
-        form.Button3.PerformClick()
-        Assert.Equal({"из них загружено: 0", "ошибочных: 1"}, form.ListBox1.Items.Cast(Of String)().Skip(2).Take(2))
+        ' A file that fails req.xsd, or whose name has no supplier part, is not loaded and counts as erroneous.
+        For Each f In {RequestFile("VALIDATION-REQ-031-P3-01-001.xml", vbCrLf, Validation.Where(Function(x) Not x.StartsWith("Пол")).ToArray()), RequestFile("zapros.xml", vbCrLf, Validation)}
+            form.OpenFileDialog1.FileName = f
+            form.Button3.PerformClick()
+            Assert.Equal({"из них загружено: 0", "ошибочных: 1"}, form.ListBox1.Items.Cast(Of String)().Skip(2).Take(2))
+        Next
         Assert.Equal(2, form.DataSet.import_table.Count)
         form.Close()
     End Sub
@@ -94,9 +96,15 @@ Public Class CheckStatisticsTests
         form.OpenFileDialog1.FileName = good
         form.Button3.PerformClick()
         Assert.Equal("ИВАНОВ|VALIDATION|ВАЛИДИРОВАН", TestDb.Scalar("SELECT f || '|' || tip || '|' || result FROM import_table"))
+        ' A malformed file, and one whose name has no supplier part, are erroneous files.
+        Dim badName = Path.Combine(Path.GetDirectoryName(good), "answer.xml")
+        IO.File.Copy(good, badName)
         IO.File.WriteAllText(good, "<ФайлПФР><Валидация_ответ>")
-        form.Button3.PerformClick()
-        Assert.Equal({"из них загружено: 0", "ошибочных: 1"}, form.ListBox1.Items.Cast(Of String)().Skip(2).Take(2))
+        For Each f In {good, badName}
+            form.OpenFileDialog1.FileName = f
+            form.Button3.PerformClick()
+            Assert.Equal({"из них загружено: 0", "ошибочных: 1"}, form.ListBox1.Items.Cast(Of String)().Skip(2).Take(2))
+        Next
         form.Close()
     End Sub
 
