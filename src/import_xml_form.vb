@@ -211,6 +211,7 @@ Public Class Import_xml_Form
         ListBox1.Items.Clear()
         kol_file = 0
         kol_error_file = 0
+        ProgressBar1.Value = 0
 
         For Each f1 As String In OpenFileDialog1.FileNames
             err = 0
