@@ -83,7 +83,7 @@ Public Class CheckStatisticsTests
             Assert.Equal({"из них загружено: 0", "ошибочных: 1"}, form.ListBox1.Items.Cast(Of String)().Skip(2).Take(2))
         Next
         ' Pressed again without choosing the files again, the button runs the same files once more.
-        GetType(Import_xml_Form).GetMethod("OpenFileDialog1_FileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form.OpenFileDialog1, New ComponentModel.CancelEventArgs()})
+        Handler(form, "OpenFileDialog1_FileOk", form.OpenFileDialog1, New ComponentModel.CancelEventArgs())
         form.Button3.PerformClick()
         form.Button3.PerformClick()
         Assert.Equal({"из них загружено: 0", "ошибочных: 1"}, form.ListBox1.Items.Cast(Of String)().Skip(2).Take(2))

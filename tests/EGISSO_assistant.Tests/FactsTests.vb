@@ -43,10 +43,6 @@ Public Class FactsTests
         answering = Nothing
     End Sub
 
-    Private Shared Sub Handler(target As Object, name As String, ParamArray args As Object())
-        target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
-    End Sub
-
     ' As a person types: focus the box, set its text; leaving it writes the value to the row.
     Private Shared Sub Type(box As Control, text As String)
         box.Focus()
@@ -209,7 +205,7 @@ Public Class FactsTests
         Assert.Equal("Выбрать", CStr(link.FormattedValue))
         Assert.True(link.ContentBounds.Width > 0)
         picker.Kl_formaDataGridView.CurrentCell = link
-        picker.GetType().GetMethod("Kl_formaDataGridView_CellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(picker, {picker.Kl_formaDataGridView, New DataGridViewCellEventArgs(0, 1)})
+        Handler(picker, "Kl_formaDataGridView_CellContentClick", picker.Kl_formaDataGridView, New DataGridViewCellEventArgs(0, 1))
         Assert.Equal("02", select_form)
     End Sub
 

@@ -179,7 +179,7 @@ Public Class PersonsTests
                                                        End Sub
                                 timer.Start()
                                 form.AnketaDataGridView.CurrentCell = form.AnketaDataGridView(1, row)
-                                form.GetType().GetMethod("AnketaDataGridView_CellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form.AnketaDataGridView, New DataGridViewCellEventArgs(1, row)})
+                                Handler(form, "AnketaDataGridView_CellContentClick", form.AnketaDataGridView, New DataGridViewCellEventArgs(1, row))
                             End Using
                         End Sub
         documents(0, "")

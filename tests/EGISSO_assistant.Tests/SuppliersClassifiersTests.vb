@@ -63,8 +63,7 @@ Public Class SuppliersClassifiersTests
         Dim form As New kl_poluch_msz_form()
         form.Show()
         form.OpenFileDialog1.FileName = path
-        GetType(kl_poluch_msz_form).GetMethod("OpenFileDialog1_FileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(form, {form.OpenFileDialog1, New ComponentModel.CancelEventArgs()})
+        Handler(form, "OpenFileDialog1_FileOk", form.OpenFileDialog1, New ComponentModel.CancelEventArgs())
 
         Dim saved = New DataSetTableAdapters.kl_mszTableAdapter().GetData()
         Assert.Equal({"01.01|Раздел один|первый", "01.02|Раздел два|второй"}, saved.Select(Function(r) r.kod & "|" & r.name & "|" & r.prim).ToArray())

@@ -4,6 +4,11 @@
 
 Public Module TestDb
 
+    ' Runs a form's private event handler, as the control's event would.
+    Public Sub Handler(target As Object, name As String, ParamArray args As Object())
+        target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
     Public Function Fresh() As String
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "egisso-" & Guid.NewGuid().ToString("N") & ".sqlite")
         Dim connectionString = "Data Source=" & path
